@@ -1,0 +1,66 @@
+Partial Class Form2
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Main_12_13 As System.Windows.Forms.Label
+    Friend WithEvents Main_12_14 As System.Windows.Forms.Label
+    Friend WithEvents Main_12_16 As System.Windows.Forms.Label
+    Friend WithEvents slide_Yaw_Gain As Infragistics.Win.UltraWinEditors.UltraTrackBar
+    Friend WithEvents slide_Yaw_Dly As Infragistics.Win.UltraWinEditors.UltraTrackBar
+    Friend WithEvents UltraTabPageControl22 As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
+    Friend WithEvents alarm_Yaw_I As System.Windows.Forms.Label
+    Friend WithEvents alarm_Yaw_cmd As System.Windows.Forms.Label
+    Friend WithEvents slide_Yaw_I As Infragistics.Win.UltraWinEditors.UltraTrackBar
+    Friend WithEvents slide_Yaw_Cmd As Infragistics.Win.UltraWinEditors.UltraTrackBar
+    Friend WithEvents Yaw_I As System.Windows.Forms.TextBox
+    Friend WithEvents Yaw_Cmd As System.Windows.Forms.TextBox
+    Friend WithEvents Label_Yaw_I As System.Windows.Forms.Label
+    Friend WithEvents Label_Yaw_Cmd As System.Windows.Forms.Label
+    Friend WithEvents PictureBox6 As System.Windows.Forms.PictureBox
+    Friend WithEvents Main_2_2_L1 As System.Windows.Forms.Label
+    Friend WithEvents Main_2_3_L2 As System.Windows.Forms.RichTextBox
+    Friend WithEvents Main_2_3_L1 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox11 As System.Windows.Forms.PictureBox
+    Friend WithEvents UltraTabPageControl1 As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
+    Friend WithEvents NO_Balance_Sys_Group As Infragistics.Win.UltraWinTabControl.UltraTabControl
+    Friend WithEvents UltraTabSharedControlsPage3 As Infragistics.Win.UltraWinTabControl.UltraTabSharedControlsPage
+    Friend WithEvents UltraTabPageControl4 As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
+    Friend WithEvents UltraTabPageControl6 As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
+    Friend WithEvents Main_3_4_L2 As System.Windows.Forms.RichTextBox
+    Friend WithEvents Main_3_4_L1 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox29 As System.Windows.Forms.PictureBox
+    Friend WithEvents UltraTabPageControl7 As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
+    Friend WithEvents UltraTabPageControl9 As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
+    Friend WithEvents Main_3_6_L2 As System.Windows.Forms.RichTextBox
+    Friend WithEvents Main_3_6_L1 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox32 As System.Windows.Forms.PictureBox
+    Friend WithEvents UltraTabPageControl8 As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
+    Friend WithEvents Main_3_5_L2 As System.Windows.Forms.RichTextBox
+    Friend WithEvents Main_3_5_L1 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox31 As System.Windows.Forms.PictureBox
+    Friend WithEvents PictureBox33 As System.Windows.Forms.PictureBox
+    Friend WithEvents RichTextBox9 As System.Windows.Forms.RichTextBox
+    Friend WithEvents Label90 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox34 As System.Windows.Forms.PictureBox
+    Friend WithEvents RichTextBox10 As System.Windows.Forms.RichTextBox
+    Friend WithEvents Label91 As System.Windows.Forms.Label
+    Friend WithEvents Label92 As System.Windows.Forms.Label
+    Friend WithEvents RichTextBox11 As System.Windows.Forms.RichTextBox
+    Friend WithEvents PictureBox35 As System.Windows.Forms.PictureBox
+    Friend WithEvents UltraTabPageControl11 As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
+    Friend WithEvents PictureBox37 As System.Windows.Forms.PictureBox
+    Friend WithEvents Main_3_1_L2 As System.Windows.Forms.RichTextBox
+    Friend WithEvents Main_3_1_L1 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox36 As System.Windows.Forms.PictureBox
+    Friend WithEvents RichTextBox12 As System.Windows.Forms.RichTextBox
+    Friend WithEvents Label93 As System.Windows.Forms.Label
+    Friend WithEvents Mechical_Gruop As Infragistics.Win.UltraWinTabControl.UltraTabControl
+    Friend WithEvents UltraTabPageControl10 As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
+    Friend WithEvents UltraTabSharedControlsPage4 As Infragistics.Win.UltraWinTabControl.UltraTabSharedControlsPage
+    Friend WithEvents UltraTabPageControl25 As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
+    Friend WithEvents PictureBox41 As System.Windows.Forms.PictureBox
+    Friend WithEvents UltraTabPageControl26 As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
+    Friend WithEvents Main_3_2_4_L2 As System.Windows.Forms.RichTextBox
+    Friend WithEvents Main_3_2_4_L1 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox42 As System.Windows.Forms.PictureBox
+
+End Class
