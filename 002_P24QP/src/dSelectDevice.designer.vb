@@ -1,4 +1,4 @@
-<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> Friend Class dSelectDevice
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> Partial Friend Class dSelectDevice
 #Region "Windows Form Designer generated code "
 	<System.Diagnostics.DebuggerNonUserCode()> Public Sub New()
 		MyBase.New()

@@ -26,7 +26,7 @@ Friend Class dSelectDevice
 		Cm_DevList.Items.Clear()
 		Cm_DevList.Items.Add("Auto Detect Device")
 		Dim DeviceName As Object
-		Dim DeviceIndex As Object
+		Dim DeviceIndex As Object = 1
 		Dim DeviceListN As Object
 		Dim CurrentDevice As Object
 		Dim DevListFreeIndex As Object
