@@ -3,7 +3,7 @@
 set -e
 root=$(cd "$(dirname "$0")/.." && pwd)
 tests=(002_P24QP/tests/P24QP.Tests.vbproj)
-bash "$root/scripts/build.sh" "${tests[@]/#/$root/}"
+bash "$root/scripts/build.sh" "${tests[@]/#/$root/}" "$root/001_OBVOLIN/src/OBVOLIN.vbproj"
 dlls=()
 for project in "${tests[@]}"; do
   dlls+=("$root/$(dirname "$project")/bin/Release/net48/$(basename "$project" .vbproj).dll")

@@ -369,7 +369,6 @@ Partial Public Class Form2
     Private sum As UShort
     Private P6box_flg As Boolean
     Private factory_flg As Boolean
-    Public msgbox_num As Integer
     ''' <summary>
     ''' Declared without bounds, so it is Nothing until an array is assigned. Reading Length or any
     ''' element before then throws NullReferenceException.
