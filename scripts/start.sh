@@ -16,6 +16,14 @@ case "$1" in
     sleep 1
     LD_PRELOAD="$root/stubs/serial/bin/ptyioctl.so" mono "$root/002_P24QP/src/$out/P24QP.exe"
     ;;
+  obvolin)
+    bash "$root/scripts/build.sh" "$root/001_OBVOLIN/src/OBVOLIN.vbproj"
+    run=$(mktemp -d)
+    cd "$run"
+    # The code's C:\My_setting\... paths resolve here, on a copy of the shipped files.
+    mkdir C: && cp -r "$root/001_OBVOLIN/src/My_setting" C:/
+    MONO_IOMAP=all LD_PRELOAD="$root/stubs/serial/bin/ptyioctl.so" mono "$root/001_OBVOLIN/src/$out/OBVOLIN.exe"
+    ;;
   *)
     echo "usage: $0 p24qp | obvolin" >&2
     exit 2

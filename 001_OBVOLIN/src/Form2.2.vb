@@ -9,7 +9,7 @@ Partial Public Class Form2
     ''' Saves the preferences, releases the serial port and then ends the whole program, so closing
     ''' this window always exits.
     ''' </summary>
-    Private Sub Form2_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub Form2_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         Dim config(6) As String
         ' The order of config(0) to config(5) is the file format: six values split by commas, with
         ' no comma after the last. For example: "True,False,True,False,2,True".

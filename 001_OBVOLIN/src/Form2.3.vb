@@ -20,7 +20,7 @@ Partial Public Class Form2
 #End Region
 
 #Region "Form & combobox show"
-    Private Sub Form2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Form2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         P1Input.Visible = False : TextBox1.Visible = False : cmbCOM.Visible = False : recall.Visible = False : cmbCOM.Visible = False : P1Input.Visible = False : Pro_value.Visible = False : rec_setting.Visible = False : ComboBox1.Visible = False : Save.Visible = False : connectBtn.Visible = False : recall.Visible = False : Open_setting.Visible = False : ComboBox2.Visible = False : Button8.Visible = False : Update_Btn.Visible = False : Clean.Visible = False : CheckBox5.Visible = True
         Update_Btn.Enabled = False : Clean.Enabled = False : Piro_Flag.Visible = False : Bell_Delay_Flag.Visible = False
         Roll_EXP_Level.Text = 0 : Rud_ACC.Text = 0 : PictureBox_Yaw_D_Flg.Visible = True : Main_Group.Tabs(6).Visible = True : Main_Group.Tabs(7).Visible = True : Main_Group.Tabs(8).Visible = True : Main_Group.Tabs(9).Visible = True : Label14.Visible = False
@@ -120,7 +120,7 @@ Partial Public Class Form2
     End Sub
 #End Region
 #Region "auto load rec_setting"  'timer1
-    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         ' The timer is stopped before connecting so a tick cannot re-enter while connectBtn_Click
         ' pumps messages.
         Timer1.Enabled = False : Timer1.Dispose()

@@ -641,7 +641,7 @@ Partial Public Class Form2
     ''' This only sets the flag. The write happens on the polling loop's next pass, so nothing is
     ''' sent unless rec_setting_Click is running.
     ''' </summary>
-    Private Sub Apply_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Apply_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Apply.Click
         send_flg = True
 
     End Sub

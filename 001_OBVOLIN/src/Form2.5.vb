@@ -3,7 +3,7 @@ Imports System.IO.Ports
 Partial Public Class Form2
     Inherits System.Windows.Forms.Form
 
-    Private Sub recall_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub recall_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Default_Btn.Click
         If factory_flg Then '不須防呆
         Else
             msgbox_num = 5 '要確認是否要回復原廠設定
@@ -34,6 +34,10 @@ Partial Public Class Form2
             tmp10_count = InStrRev(temp_Default, vbCr)
             temp_Default = Microsoft.VisualBasic.Left(temp_Default, tmp10_count) 'default預設是有輸入參數到ready中的
             recall_dataSep = temp_Default.Split(",".ToCharArray())
+            ' The factory values go to the boxes through the settings file loader, in its order.
+            Dim factory_file As String = System.IO.Path.GetTempFileName()
+            System.IO.File.WriteAllLines(factory_file, recall_dataSep)
+            fname = factory_file : Open_setting_Click(sender, e) : System.IO.File.Delete(factory_file)
 
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -280,7 +284,7 @@ Partial Public Class Form2
     ''' slider update. Apply is one button shared by all boxes, so its state follows the box edited
     ''' last.
     ''' </summary>
-    Private Sub P1_t09_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub P1_t09_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Roll_Cmd.TextChanged
         User_Change_Data_Flg = True
         If IsNumeric(Roll_Cmd.Text) = False Then
             ErrorProvider1.SetError(Roll_Cmd, "Not a numeric value.")
@@ -312,7 +316,7 @@ Partial Public Class Form2
         Roll_Cmd.Text = Int(slide_Roll_Cmd.Value)
     End Sub
 
-    Private Sub Cyclic_Pump_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Cyclic_Pump_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cyclic_Pump.TextChanged
         User_Change_Data_Flg = True
         If IsNumeric(Cyclic_Pump.Text) = False Then
             ErrorProvider1.SetError(Cyclic_Pump, "Not a numeric value.")
@@ -337,7 +341,7 @@ Partial Public Class Form2
         End Try
     End Sub
 
-    Private Sub slide_Cyclic_Pump_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub slide_Cyclic_Pump_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles slide_Cyclic_Pump.ValueChanged
         User_Change_Data_Flg = True
         Cyclic_Pump.ForeColor = Color.Red
         Cyclic_Pump.Text = Int(slide_Cyclic_Pump.Value)

@@ -83,7 +83,7 @@ Partial Public Class Form2
 
     End Sub
 
-    Private Sub Roll_EXP_Level_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Roll_EXP_Level_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Roll_EXP_Level.TextChanged
         User_Change_Data_Flg = True
         ' The numeric check clears the error and enables Apply first. The range test below may
         ' take both back, so the two checks must stay in this order.
@@ -114,7 +114,7 @@ Partial Public Class Form2
         End Try
 
     End Sub
-    Private Sub slide_Roll_EXP_Level_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub slide_Roll_EXP_Level_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles slide_Roll_EXP_Level.ValueChanged
         User_Change_Data_Flg = True
         Roll_EXP_Level.ForeColor = Color.Red
         Roll_EXP_Level.Text = Int(slide_Roll_EXP_Level.Value)
@@ -391,7 +391,7 @@ Partial Public Class Form2
 
 
     End Sub
-    Private Sub P1_t25_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub P1_t25_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Piro_Opt.TextChanged
         If Not IsNumeric(Piro_Opt.Text) Then
             ErrorProvider1.SetError(Piro_Opt, "Not a numeric value.")
             Apply.Enabled = False
@@ -417,12 +417,12 @@ Partial Public Class Form2
         End Try
         User_Change_Data_Flg = True
     End Sub
-    Private Sub slide33_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub slide33_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles slide_Piro_Opt.ValueChanged
         Piro_Opt.ForeColor = Color.Red
         Piro_Opt.Text = Int(slide_Piro_Opt.Value)
         User_Change_Data_Flg = True
     End Sub
-    Private Sub P1_t18_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub P1_t18_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Bell_Delay.TextChanged
         User_Change_Data_Flg = True
         If Not IsNumeric(Bell_Delay.Text) Then
             ErrorProvider1.SetError(Bell_Delay, "Not a numeric value.")
@@ -446,7 +446,7 @@ Partial Public Class Form2
 
 
     End Sub
-    Private Sub Slide24_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Slide24_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles slide_Bell_Delay.ValueChanged
         User_Change_Data_Flg = True
         Bell_Delay.ForeColor = Color.Red
         Bell_Delay.Text = Int(slide_Bell_Delay.Value)
@@ -456,7 +456,7 @@ Partial Public Class Form2
     ''' <summary>
     ''' This box has no alarm label, so only the error provider reports a bad value.
     ''' </summary>
-    Private Sub Piro_Flag_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Piro_Flag_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Piro_Flag.TextChanged
         User_Change_Data_Flg = True
         If Not IsNumeric(Piro_Flag.Text) Then
             ErrorProvider1.SetError(Piro_Flag, "Not a numeric value.")
@@ -530,7 +530,7 @@ Partial Public Class Form2
     ''' ScanActiveFlag reads inverted against the picture. After the flip, False means the on image
     ''' and Piro_Flag text 1, and True means off and text 0.
     ''' </summary>
-    Private Sub PictureBox3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PictureBox3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox3.Click
         User_Change_Data_Flg = True
         ScanActiveFlag = Not ScanActiveFlag
         If ScanActiveFlag = False Then
@@ -546,7 +546,7 @@ Partial Public Class Form2
     ''' PollActiveFlag reads inverted against the picture. After the flip, False means on,
     ''' Bell_Delay_Flag text 1, and the Bell_Delay box and slider enabled.
     ''' </summary>
-    Private Sub PictureBox4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PictureBox4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox4.Click
         User_Change_Data_Flg = True
         PollActiveFlag = Not PollActiveFlag
         If PollActiveFlag = False Then

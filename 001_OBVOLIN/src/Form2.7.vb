@@ -564,7 +564,7 @@ Partial Public Class Form2
         Main_Group.Tabs(9).Visible = True
     End Sub
 
-    Private Sub Line_Tab_Group_SelectedTabChanged(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinTabControl.SelectedTabChangedEventArgs)
+    Private Sub Line_Tab_Group_SelectedTabChanged(ByVal sender As Object, ByVal e As Infragistics.Win.UltraWinTabControl.SelectedTabChangedEventArgs) Handles Line_Tab_Group.SelectedTabChanged
 
         ' Tabs selected by Conti_Btn_Click are skipped here, because that method sets LineStep
         ' itself.

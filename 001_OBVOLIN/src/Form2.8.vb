@@ -96,7 +96,7 @@ Partial Public Class Form2
     End Sub
 
     '-----Main Tab Group-----
-    Private Sub Main_Group_SelectedTabChanged(ByVal sender As System.Object, ByVal e As Infragistics.Win.UltraWinTabControl.SelectedTabChangedEventArgs)
+    Private Sub Main_Group_SelectedTabChanged(ByVal sender As System.Object, ByVal e As Infragistics.Win.UltraWinTabControl.SelectedTabChangedEventArgs) Handles Main_Group.SelectedTabChanged
 
         ' These are hidden up front, so every tab except 11 leaves them hidden.
         Update_Btn.Visible = False
@@ -381,7 +381,7 @@ Partial Public Class Form2
         End If
     End Sub
     '-----Fly_style_Group-----
-    Private Sub Fly_style_ActiveTabChanged(ByVal sender As System.Object, ByVal e As Infragistics.Win.UltraWinTabControl.ActiveTabChangedEventArgs)
+    Private Sub Fly_style_ActiveTabChanged(ByVal sender As System.Object, ByVal e As Infragistics.Win.UltraWinTabControl.ActiveTabChangedEventArgs) Handles Fly_style_setting.ActiveTabChanged
         Try
             Fly_style_index_2 = Fly_style_setting.ActiveTab.Index
 
@@ -389,7 +389,7 @@ Partial Public Class Form2
 
         End Try
     End Sub
-    Private Sub Fly_style_ActiveTabChanging(ByVal sender As System.Object, ByVal e As Infragistics.Win.UltraWinTabControl.ActiveTabChangingEventArgs)
+    Private Sub Fly_style_ActiveTabChanging(ByVal sender As System.Object, ByVal e As Infragistics.Win.UltraWinTabControl.ActiveTabChangingEventArgs) Handles Fly_style_setting.ActiveTabChanging
 
         Try
             Fly_style_index_1 = Fly_style_setting.ActiveTab.Index
@@ -401,7 +401,7 @@ Partial Public Class Form2
     ''' <summary>
     ''' Same revert-once rule as NO_Balance_Sys_Group, using the Fly_style_ fields.
     ''' </summary>
-    Private Sub Fly_style_SelectedTabChanged(ByVal sender As System.Object, ByVal e As Infragistics.Win.UltraWinTabControl.SelectedTabChangedEventArgs)
+    Private Sub Fly_style_SelectedTabChanged(ByVal sender As System.Object, ByVal e As Infragistics.Win.UltraWinTabControl.SelectedTabChangedEventArgs) Handles Fly_style_setting.SelectedTabChanged
         If Not Stop_Mouse_Click Then
 
             If Fly_style_index_1 <> Fly_style_index_2 Then
@@ -462,7 +462,7 @@ Partial Public Class Form2
 
 
     '-----Reald_btn-----
-    Private Sub Readl_Btn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Readl_Btn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Read_Btn.Click
         show_adv_setting_only() '-----read data only and not move directory-----
 
         ' Both flags are set after show_adv_setting_only returns, so that call sees their earlier
