@@ -17,11 +17,16 @@ case "$1" in
     LD_PRELOAD="$root/stubs/serial/bin/ptyioctl.so" mono "$root/002_P24QP/src/$out/P24QP.exe"
     ;;
   obvolin)
-    bash "$root/scripts/build.sh" "$root/001_OBVOLIN/src/OBVOLIN.vbproj"
-    run=$(mktemp -d)
+    bash "$root/scripts/build.sh" "$root/001_OBVOLIN/src/OBVOLIN.vbproj" "$root/stubs/GyroUnit/GyroUnit.vbproj"
+    # The run folder is laid anew from the shipped files, so the code's C:\My_setting\... paths
+    # resolve to a copy; the unit keeps its settings in run/unit.bin from one start to the next.
+    run="$root/run/obvolin"
+    rm -rf "$run" && mkdir -p "$run/C:" && cp -r "$root/001_OBVOLIN/src/My_setting" "$run/C:/"
     cd "$run"
-    # The code's C:\My_setting\... paths resolve here, on a copy of the shipped files.
-    mkdir C: && cp -r "$root/001_OBVOLIN/src/My_setting" C:/
+    # The unit stand-in answers behind a pseudo-terminal linked as COM3, where the driver finds it.
+    socat PTY,link=COM3,raw,echo=0 EXEC:"mono $root/stubs/GyroUnit/$out/GyroUnit.exe $root/run/unit.bin" &
+    trap 'kill %1 2>/dev/null' EXIT
+    sleep 1
     MONO_IOMAP=all LD_PRELOAD="$root/stubs/serial/bin/ptyioctl.so" mono "$root/001_OBVOLIN/src/$out/OBVOLIN.exe"
     ;;
   *)

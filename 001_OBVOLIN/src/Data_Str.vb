@@ -62,7 +62,7 @@ Public Structure Data_Str
     Public RPM_Cmd As UShort
     Public Empty As Byte
     Public Garbage_01 As Byte
-    <MarshalAs(UnmanagedType.ByValArray, SizeConst:=60)> _
+    <MarshalAs(UnmanagedType.ByValArray, SizeConst:=62)> _
     Public Reserved() As Byte
     Public CheckSum As Byte
 End Structure
