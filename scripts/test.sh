@@ -2,8 +2,8 @@
 # Builds everything and runs all tests under Mono and Xvfb; ends with "N passed, N failed".
 set -e
 root=$(cd "$(dirname "$0")/.." && pwd)
-tests=(002_P24QP/tests/P24QP.Tests.vbproj)
-bash "$root/scripts/build.sh" "${tests[@]/#/$root/}" "$root/001_OBVOLIN/src/OBVOLIN.vbproj"
+tests=(002_P24QP/tests/P24QP.Tests.vbproj 001_OBVOLIN/tests/OBVOLIN.Tests.vbproj)
+bash "$root/scripts/build.sh" "${tests[@]/#/$root/}"
 dlls=()
 for project in "${tests[@]}"; do
   dlls+=("$root/$(dirname "$project")/bin/Release/net48/$(basename "$project" .vbproj).dll")
@@ -11,8 +11,10 @@ done
 # The tests run in a new folder, where they link the device stand-ins as the ports they name.
 run=$(mktemp -d)
 cd "$run"
+# OBVOLIN reads its C:\My_setting\... files here, on a copy of the shipped ones.
+mkdir C: && cp -r "$root/001_OBVOLIN/src/My_setting" C:/
 status=0
-LD_PRELOAD="$root/stubs/serial/bin/ptyioctl.so" MONO_IOMAP=all xvfb-run -a \
+RUN_FOLDER="$run" LD_PRELOAD="$root/stubs/serial/bin/ptyioctl.so" MONO_IOMAP=all xvfb-run -a \
   mono ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe \
   "${dlls[@]}" -noshadow -parallel none -xml "$run/results.xml" || status=$?
 python3 - "$run/results.xml" <<'PY'

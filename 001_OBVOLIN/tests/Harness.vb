@@ -1,0 +1,98 @@
+' Drives Form2 as the program does: a Form2 in a chosen language, steps run from a timer so that
+' they also run inside the modal dialogs and the polling loop that the program enters, and the
+' unit stand-in linked as COM3 in the working directory (the run folder).
+Friend Module Harness
+    Function NewForm2(ByVal Language As Byte) As Form2
+        OBVOLIN.My.MyProject.Forms.Form0.lang_select = Language
+        Dim Form As New Form2()
+        Form.Show()
+        Return Form
+    End Function
+
+    ' Each step returns True when it is done; the next one runs on a later tick. Each step has a
+    ' timer of its own, since a timer does not tick again while its own handler runs. The timers
+    ' are kept for the next test: under Mono, timers made anew after a polling loop do not tick.
+    Private ReadOnly Tickers As New List(Of Timer)
+    Private Steps() As Func(Of Boolean) = {}
+    Private Index As Integer
+    Private Deadline As Date
+    Private Stopping As Form2
+
+    Function RunSteps(ByVal Seconds As Integer, ByVal ParamArray NewSteps() As Func(Of Boolean)) As Boolean
+        Steps = NewSteps
+        Index = 0
+        Deadline = Now.AddSeconds(Seconds)
+        Do While Tickers.Count < Steps.Length
+            Dim Current As Integer = Tickers.Count
+            Dim Ticker As New Timer With {.Interval = 50}
+            AddHandler Ticker.Tick, Sub()
+                                        ' Past the deadline the last step (which ends the polling) runs at once.
+                                        If Now > Deadline And Index < Steps.Length - 1 Then Index = Steps.Length - 1
+                                        If Stopping IsNot Nothing Then Stopping.update_noClick = True
+                                        If Index <> Current Or Current >= Steps.Length Then Return
+                                        Index = Current + 1
+                                        If Not Steps(Current)() AndAlso Index = Current + 1 Then Index = Current
+                                    End Sub
+            Tickers.Add(Ticker)
+            Ticker.Start()
+        Loop
+        Do While Index < Steps.Length And Now < Deadline
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        Loop
+        RunSteps = Index >= Steps.Length And Now < Deadline
+        Steps = New Func(Of Boolean)() {}
+        Stopping = Nothing
+    End Function
+
+    ' Closes the open message box and gives its text; Nothing while none is open.
+    Function CloseMessageBox() As String
+        For Each Open As Form In Application.OpenForms
+            If Open.GetType().Name = "MessageBoxForm" Then
+                Dim Text As String = Open.GetType().GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(Open)
+                Open.Close()
+                Return Text
+            End If
+        Next
+        Return Nothing
+    End Function
+
+    Function Click(ByVal Target As Control) As Boolean
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(Target, New Object() {EventArgs.Empty})
+        Return True
+    End Function
+
+    Function Press(ByVal Item As ToolStripItem) As Boolean
+        Item.PerformClick()
+        Return True
+    End Function
+
+    ' Links the unit stand-in, keeping its block in Memory, as COM3 in the working directory.
+    Function StartUnit(ByVal Memory As String) As Process
+        Dim Unit As Process = Process.Start("socat", "PTY,link=COM3,raw,echo=0 EXEC:""mono " & IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "GyroUnit.exe") & " " & Memory & """")
+        For Wait As Integer = 1 To 100
+            If IO.File.Exists("COM3") Then Exit For
+            Threading.Thread.Sleep(50)
+        Next
+        Return Unit
+    End Function
+
+    ' Ends the polling loops the way an unplugged cable does, without the warning (update_noClick
+    ' is set again for each loop as it returns), and returns.
+    Function StopPolling(ByVal Form As Form2) As Boolean
+        Stopping = Form
+        Form.update_noClick = True
+        CType(GetType(Form2).GetField("_RS232", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(Form), IO.Ports.SerialPort).Close()
+        Return True
+    End Function
+
+    Sub StopUnit(ByVal Unit As Process, ByVal Form As Form2)
+        ' Timer1_Tick disposes Timer1 (which takes it out of the form's components) and enables it
+        ' again, so disposing the form alone would leave it ticking.
+        Form.Timer1.Enabled = False
+        Form.Dispose()
+        ' Ended with SIGTERM, socat removes the link and ends the unit.
+        Process.Start("kill", Unit.Id.ToString()).WaitForExit()
+        Unit.WaitForExit()
+    End Sub
+End Module
