@@ -136,6 +136,23 @@ Public Class Form2Tests
     End Sub
 
     <Fact>
+    Public Sub SavedSettingsFileOpensAgain()
+        Using Form As Form2 = NewForm2(2)
+            Dim Saved As String = IO.Path.Combine(Environment.CurrentDirectory, "saved.txt")
+            IO.File.Delete(Saved)
+            Form.Roll_Cmd.Text = "66"
+            Assert.True(RunSteps(20, Function() Press(Form.ToolStrip_Save), Function() AnswerFileDialog(Saved)))
+            Dim Lines() As String = IO.File.ReadAllLines(Saved)
+            Assert.Equal(26, Lines.Length)
+            Assert.Equal("66;", Lines(7))
+            Form.Roll_Cmd.Text = "10"
+            Form.fname = Saved
+            Form.ToolStrip_Open.PerformClick()
+            Assert.Equal("66", Form.Roll_Cmd.Text)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub SettingsFilesOpenInBothFormsAndStopAtANonNumber()
         Using Form As Form2 = NewForm2(2)
             Dim Lines As New List(Of String)

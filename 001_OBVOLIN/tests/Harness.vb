@@ -57,6 +57,23 @@ Friend Module Harness
         Return Nothing
     End Function
 
+    ' Fills in the open file dialog's name box with FileName and presses its Save or Open button.
+    Function AnswerFileDialog(ByVal FileName As String) As Boolean
+        For Each Open As Form In Application.OpenForms
+            If Open.GetType().Name = "DialogForm" Then
+                Dim Controls As New List(Of Control) From {Open}
+                For Index As Integer = 0 To Integer.MaxValue
+                    If Index >= Controls.Count Then Exit For
+                    Controls.AddRange(Controls(Index).Controls.Cast(Of Control))
+                Next
+                Controls.OfType(Of ComboBox).First(Function(Box) Box.DropDownStyle = ComboBoxStyle.DropDown).Text = FileName
+                Controls.OfType(Of Button).First(Function(Button) Button.Text = "Save" Or Button.Text = "Open").PerformClick()
+                Return True
+            End If
+        Next
+        Return False
+    End Function
+
     Function Click(ByVal Target As Control) As Boolean
         GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(Target, New Object() {EventArgs.Empty})
         Return True
