@@ -18,10 +18,11 @@ case "$1" in
     ;;
   obvolin)
     bash "$root/scripts/build.sh" "$root/001_OBVOLIN/src/OBVOLIN.vbproj" "$root/stubs/GyroUnit/GyroUnit.vbproj"
-    # The run folder is laid anew from the shipped files, so the code's C:\My_setting\... paths
-    # resolve to a copy; the unit keeps its settings in run/unit.bin from one start to the next.
+    # The first start lays the run folder from the shipped files, so the code's C:\My_setting\...
+    # paths resolve to a copy that keeps the preferences; the unit keeps its settings in
+    # run/unit.bin from one start to the next.
     run="$root/run/obvolin"
-    rm -rf "$run" && mkdir -p "$run/C:" && cp -r "$root/001_OBVOLIN/src/My_setting" "$run/C:/"
+    [ -d "$run" ] || { mkdir -p "$run/C:" && cp -r "$root/001_OBVOLIN/src/My_setting" "$run/C:/"; }
     cd "$run"
     # The unit stand-in answers behind a pseudo-terminal linked as COM3, where the driver finds it.
     socat PTY,link=COM3,raw,echo=0 EXEC:"mono $root/stubs/GyroUnit/$out/GyroUnit.exe $root/run/unit.bin" &
