@@ -18,15 +18,15 @@ Public Class UnitTests
         StopUnit(Unit, Form)
     End Sub
 
-    <Fact>
-    Public Sub ApplyWritesToTheUnit()
+    ' Once connected, types RollCommand into its box, presses Button and gives the message shown.
+    Private Function EditAndPress(ByVal RollCommand As String, ByVal Press As Func(Of Form2, Button)) As String
         Dim Unit As Process = StartUnit("unit.bin")
         Dim Form As Form2 = NewForm2(2)
         Dim Message As String = Nothing
         Assert.True(RunSteps(20, Function() Form.Version.Text = "3.1",
                              Function()
-                                 Form.Roll_Cmd.Text = "66"
-                                 Return Click(Form.Apply)
+                                 Form.Roll_Cmd.Text = RollCommand
+                                 Return Click(Press(Form))
                              End Function,
                              Function()
                                  Message = CloseMessageBox()
@@ -34,28 +34,18 @@ Public Class UnitTests
                              End Function,
                              Function() StopPolling(Form)))
         StopUnit(Unit, Form)
-        Assert.Equal("Write OK!", Message)
+        EditAndPress = Message & " " & Form.Roll_Cmd.Text
+    End Function
+
+    <Fact>
+    Public Sub ApplyWritesToTheUnit()
+        Assert.Equal("Write OK! 66", EditAndPress("66", Function(Form) Form.Apply))
         Assert.Equal(66, IO.File.ReadAllBytes("unit.bin")(7))
     End Sub
 
     <Fact>
     Public Sub ReadShowsTheUnitsValues()
-        Dim Unit As Process = StartUnit("unit.bin")
-        Dim Form As Form2 = NewForm2(2)
-        Dim Message As String = Nothing
-        Assert.True(RunSteps(20, Function() Form.Version.Text = "3.1",
-                             Function()
-                                 Form.Roll_Cmd.Text = "12"
-                                 Return Click(Form.Read_Btn)
-                             End Function,
-                             Function()
-                                 Message = CloseMessageBox()
-                                 Return Message IsNot Nothing
-                             End Function,
-                             Function() StopPolling(Form)))
-        StopUnit(Unit, Form)
-        Assert.Equal("Read OK!", Message)
-        Assert.Equal("60", Form.Roll_Cmd.Text)
+        Assert.Equal("Read OK! 60", EditAndPress("12", Function(Form) Form.Read_Btn))
     End Sub
 
     <Fact>
