@@ -30,9 +30,10 @@ Public Class Form2Tests
 
     <Fact>
     Public Sub LanguageChosenOnForm0ReachesForm2()
+        IO.File.WriteAllText("C:\My_setting\3GX\MiteTor\rev_v1.2.txt", "True,False,True,False,4,True")
         Dim Start As Form0 = OBVOLIN.My.MyProject.Forms.Form0
         Start.Show()
-        Assert.Equal(1, Start.Lang_List.SelectedIndex)
+        Assert.Equal(3, Start.Lang_List.SelectedIndex)
         Start.Lang_List.SelectedIndex = 2
         Start.Start_Btn.PerformClick()
         Dim Shown As Form2 = OBVOLIN.My.MyProject.Forms.Form2
