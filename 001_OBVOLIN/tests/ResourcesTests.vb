@@ -36,6 +36,14 @@ Public Class ResourcesTests
         Next
     End Sub
 
+    <Fact>
+    Public Sub EveryImageTheCodeShowsResolves()
+        For Each Image In {Resources._on, Resources.off, Resources.Status_Yellow, Resources.Status_Green, Resources.Status_Red,
+                           Resources._3GX_c, Resources.ch_msg_01, Resources.ch_msg_05, Resources.back_g, Resources.back_b}
+            Assert.NotNull(Image)
+        Next
+    End Sub
+
     ' Split as recall_Click splits them, the factory settings give entries 0 to 24 in the ranges
     ' that Open_setting_Click and the value boxes accept.
     <Fact>
