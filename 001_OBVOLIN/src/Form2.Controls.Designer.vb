@@ -2172,14 +2172,14 @@ Partial Class Form2
         '
         'Main_12_1
         '
-        Me.Main_12_1.Location = New System.Drawing.Point(10, 23)
+        Me.Main_12_1.Location = New System.Drawing.Point(10, 44)
         Me.Main_12_1.Name = "Main_12_1"
         Me.Main_12_1.Size = New System.Drawing.Size(150, 20)
         Me.Main_12_1.TabIndex = 195
         '
         'Roll_Rev
         '
-        Me.Roll_Rev.Location = New System.Drawing.Point(170, 20)
+        Me.Roll_Rev.Location = New System.Drawing.Point(195, 41)
         Me.Roll_Rev.Name = "Roll_Rev"
         Me.Roll_Rev.Size = New System.Drawing.Size(100, 20)
         Me.Roll_Rev.TabIndex = 196
@@ -2187,14 +2187,14 @@ Partial Class Form2
         '
         'Main_12_2
         '
-        Me.Main_12_2.Location = New System.Drawing.Point(10, 53)
+        Me.Main_12_2.Location = New System.Drawing.Point(10, 114)
         Me.Main_12_2.Name = "Main_12_2"
         Me.Main_12_2.Size = New System.Drawing.Size(150, 20)
         Me.Main_12_2.TabIndex = 197
         '
         'E250
         '
-        Me.E250.Location = New System.Drawing.Point(170, 50)
+        Me.E250.Location = New System.Drawing.Point(195, 111)
         Me.E250.Name = "E250"
         Me.E250.Size = New System.Drawing.Size(100, 20)
         Me.E250.TabIndex = 198
@@ -2202,14 +2202,14 @@ Partial Class Form2
         '
         'Main_12_3
         '
-        Me.Main_12_3.Location = New System.Drawing.Point(10, 83)
+        Me.Main_12_3.Location = New System.Drawing.Point(10, 182)
         Me.Main_12_3.Name = "Main_12_3"
         Me.Main_12_3.Size = New System.Drawing.Size(150, 20)
         Me.Main_12_3.TabIndex = 199
         '
         'Digital
         '
-        Me.Digital.Location = New System.Drawing.Point(170, 80)
+        Me.Digital.Location = New System.Drawing.Point(195, 179)
         Me.Digital.Name = "Digital"
         Me.Digital.Size = New System.Drawing.Size(100, 20)
         Me.Digital.TabIndex = 200
@@ -2217,14 +2217,14 @@ Partial Class Form2
         '
         'Main_12_4
         '
-        Me.Main_12_4.Location = New System.Drawing.Point(10, 113)
+        Me.Main_12_4.Location = New System.Drawing.Point(10, 252)
         Me.Main_12_4.Name = "Main_12_4"
         Me.Main_12_4.Size = New System.Drawing.Size(150, 20)
         Me.Main_12_4.TabIndex = 201
         '
         'CCPM_Normal
         '
-        Me.CCPM_Normal.Location = New System.Drawing.Point(170, 110)
+        Me.CCPM_Normal.Location = New System.Drawing.Point(195, 249)
         Me.CCPM_Normal.Name = "CCPM_Normal"
         Me.CCPM_Normal.Size = New System.Drawing.Size(100, 20)
         Me.CCPM_Normal.TabIndex = 202
@@ -2232,14 +2232,14 @@ Partial Class Form2
         '
         'Main_12_5
         '
-        Me.Main_12_5.Location = New System.Drawing.Point(10, 143)
+        Me.Main_12_5.Location = New System.Drawing.Point(10, 334)
         Me.Main_12_5.Name = "Main_12_5"
         Me.Main_12_5.Size = New System.Drawing.Size(150, 20)
         Me.Main_12_5.TabIndex = 203
         '
         'Ele_Rev
         '
-        Me.Ele_Rev.Location = New System.Drawing.Point(170, 140)
+        Me.Ele_Rev.Location = New System.Drawing.Point(195, 331)
         Me.Ele_Rev.Name = "Ele_Rev"
         Me.Ele_Rev.Size = New System.Drawing.Size(100, 20)
         Me.Ele_Rev.TabIndex = 204
@@ -2247,14 +2247,14 @@ Partial Class Form2
         '
         'Main_12_6
         '
-        Me.Main_12_6.Location = New System.Drawing.Point(10, 173)
+        Me.Main_12_6.Location = New System.Drawing.Point(10, 361)
         Me.Main_12_6.Name = "Main_12_6"
         Me.Main_12_6.Size = New System.Drawing.Size(150, 20)
         Me.Main_12_6.TabIndex = 205
         '
         'Yaw_Rev
         '
-        Me.Yaw_Rev.Location = New System.Drawing.Point(170, 170)
+        Me.Yaw_Rev.Location = New System.Drawing.Point(195, 358)
         Me.Yaw_Rev.Name = "Yaw_Rev"
         Me.Yaw_Rev.Size = New System.Drawing.Size(100, 20)
         Me.Yaw_Rev.TabIndex = 206
@@ -2262,14 +2262,14 @@ Partial Class Form2
         '
         'Main_12_7
         '
-        Me.Main_12_7.Location = New System.Drawing.Point(10, 203)
+        Me.Main_12_7.Location = New System.Drawing.Point(10, 389)
         Me.Main_12_7.Name = "Main_12_7"
         Me.Main_12_7.Size = New System.Drawing.Size(150, 20)
         Me.Main_12_7.TabIndex = 207
         '
         'Half_PWM
         '
-        Me.Half_PWM.Location = New System.Drawing.Point(170, 200)
+        Me.Half_PWM.Location = New System.Drawing.Point(195, 386)
         Me.Half_PWM.Name = "Half_PWM"
         Me.Half_PWM.Size = New System.Drawing.Size(100, 20)
         Me.Half_PWM.TabIndex = 208
@@ -2277,14 +2277,14 @@ Partial Class Form2
         '
         'Main_12_8
         '
-        Me.Main_12_8.Location = New System.Drawing.Point(10, 233)
+        Me.Main_12_8.Location = New System.Drawing.Point(10, 418)
         Me.Main_12_8.Name = "Main_12_8"
         Me.Main_12_8.Size = New System.Drawing.Size(150, 20)
         Me.Main_12_8.TabIndex = 209
         '
         'Version
         '
-        Me.Version.Location = New System.Drawing.Point(170, 230)
+        Me.Version.Location = New System.Drawing.Point(195, 415)
         Me.Version.Name = "Version"
         Me.Version.Size = New System.Drawing.Size(100, 20)
         Me.Version.TabIndex = 210
@@ -2484,16 +2484,16 @@ Partial Class Form2
         '
         'Main_13_1
         '
-        Me.Main_13_1.Location = New System.Drawing.Point(10, 270)
+        Me.Main_13_1.Location = New System.Drawing.Point(310, 400)
         Me.Main_13_1.Name = "Main_13_1"
-        Me.Main_13_1.Size = New System.Drawing.Size(260, 20)
+        Me.Main_13_1.Size = New System.Drawing.Size(600, 20)
         Me.Main_13_1.TabIndex = 235
         '
         'Main_13_2
         '
-        Me.Main_13_2.Location = New System.Drawing.Point(10, 295)
+        Me.Main_13_2.Location = New System.Drawing.Point(310, 425)
         Me.Main_13_2.Name = "Main_13_2"
-        Me.Main_13_2.Size = New System.Drawing.Size(260, 160)
+        Me.Main_13_2.Size = New System.Drawing.Size(600, 60)
         Me.Main_13_2.TabIndex = 236
         Me.Main_13_2.ReadOnly = True
         '
