@@ -1,13 +1,7 @@
-Imports Microsoft.VisualBasic.Compatibility.VB6.Support
-
 Public Class P24QPTests
-	' Fills the fuse dialog's address list the way Sub Main does.
 	Private Shared Function NewFuseDialog() As dWriteFuses
 		Dim Fuses As New dWriteFuses()
-		For Address As Integer = &H300000 To &H300002
-			Fuses.C_ConfigBytes.Items.Add(Hex(Address))
-			SetItemData(Fuses.C_ConfigBytes, Fuses.C_ConfigBytes.Items.Count - 1, Address)
-		Next
+		AddConfigAddresses(Fuses)
 		Fuses.Show()
 		Return Fuses
 	End Function
@@ -52,7 +46,8 @@ Public Class P24QPTests
 				Assert.Equal("F3", Fuses.Text1.Text)
 			End Using
 		Finally
-			Device.Kill()
+			' Ended with SIGTERM, socat removes the link and ends the device.
+			Process.Start("kill", Device.Id.ToString()).WaitForExit()
 			Device.WaitForExit()
 		End Try
 	End Sub
