@@ -1,6 +1,6 @@
 #!/usr/bin/env bash
 # Starts one program with the stand-ins it needs: scripts/start.sh p24qp | obvolin
-# It builds first and runs in a new folder, so a run never changes the shipped files.
+# It builds first and runs in a folder of its own, on copies, so a run never changes the shipped files.
 set -e
 root=$(cd "$(dirname "$0")/.." && pwd)
 out=bin/Release/net48
