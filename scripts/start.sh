@@ -22,7 +22,7 @@ case "$1" in
     # paths resolve to a copy that keeps the preferences; the unit keeps its settings in
     # run/unit.bin from one start to the next.
     run="$root/run/obvolin"
-    [ -d "$run" ] || { mkdir -p "$run/C:" && cp -r "$root/001_OBVOLIN/src/My_setting" "$run/C:/"; }
+    [ -d "$run" ] || { mkdir -p "$run" && cd "$run" && bash "$root/scripts/runfolder.sh"; }
     cd "$run"
     # The unit stand-in answers behind a pseudo-terminal linked as COM3, where the driver finds it.
     socat PTY,link=COM3,raw,echo=0 EXEC:"mono $root/stubs/GyroUnit/$out/GyroUnit.exe $root/run/unit.bin" &

@@ -12,7 +12,7 @@ done
 run=$(mktemp -d)
 cd "$run"
 # OBVOLIN reads its C:\My_setting\... files here, on a copy of the shipped ones.
-mkdir C: && cp -r "$root/001_OBVOLIN/src/My_setting" C:/
+bash "$root/scripts/runfolder.sh"
 status=0
 RUN_FOLDER="$run" LD_PRELOAD="$root/stubs/serial/bin/ptyioctl.so" MONO_IOMAP=all xvfb-run -a \
   mono ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe \

@@ -619,4 +619,16 @@ Partial Public Class Form2
         End If
 
     End Sub
+
+    Private Sub ToolStrip_instr_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStrip_instr.Click
+        Process.Start(Manual_select)
+    End Sub
+
+    ' Yes sends the block with Empty zeroed on the next polling pass, which then ends the polling,
+    ' and the next Update opens the Former folder.
+    Private Sub Clean_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Clean.Click
+        If MsgBox(Clean_MSG, vbYesNo) = vbYes Then
+            clean_flg = True : down_grade = True : send_flg = True
+        End If
+    End Sub
 End Class

@@ -44,6 +44,30 @@ Public Class Form2Tests
     End Sub
 
     <Fact>
+    Public Sub NewerUpdateIsOfferedAndNoLoadsAsUsual()
+        IO.File.WriteAllText("C:\My_setting\3GX\MiteTor\Update\version.txt", "11,30")
+        Dim Start As Form0 = OBVOLIN.My.MyProject.Forms.Form0
+        Start.Show()
+        Dim Prompt As String = Nothing
+        Try
+            Assert.True(RunSteps(10, Function() Click(Start.Start_Btn),
+                                 Function()
+                                     Prompt = CloseMessageBox("No")
+                                     Return Prompt IsNot Nothing
+                                 End Function))
+        Finally
+            IO.File.WriteAllText("C:\My_setting\3GX\MiteTor\Update\version.txt", "10,30")
+        End Try
+        Dim Shown As Form2 = OBVOLIN.My.MyProject.Forms.Form2
+        Assert.Equal("3GX Update has new Version", Prompt)
+        Assert.True(Shown.Visible)
+        Assert.Equal("55", Shown.Roll_Cmd.Text)
+        Shown.Timer1.Enabled = False
+        Shown.Dispose()
+        Start.Dispose()
+    End Sub
+
+    <Fact>
     Public Sub EditingABoxValidatesItAndMovesItsSlider()
         Using Form As Form2 = NewForm2(2)
             Form.Main_Group.Tabs(6).Selected = True
@@ -133,6 +157,28 @@ Public Class Form2Tests
             Assert.Equal(2, Form.Line_Tab_Group.ActiveTab.Index)
             Form.Back_Btn.PerformClick()
             Assert.Equal(1, Form.Line_Tab_Group.ActiveTab.Index)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ADirectClickOnASetupTabIsUndone()
+        Using Form As Form2 = NewForm2(2)
+            Form.Main_Group.Tabs(2).Selected = True
+            Dim Left As Integer = Form.NO_Balance_Sys_Group.ActiveTab.Index
+            Form.NO_Balance_Sys_Group.Tabs(3).Selected = True
+            Assert.Equal(Left, Form.NO_Balance_Sys_Group.ActiveTab.Index)
+            Form.Conti_Btn.PerformClick()
+            Form.Conti_Btn.PerformClick()
+            Assert.Equal(1, Form.NO_Balance_Sys_Group.ActiveTab.Index)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ManualRunsTheLanguagesManual()
+        Using Form As Form2 = NewForm2(2)
+            Form.Manual_select = WriteProgram("manual", "manual-shown")
+            Form.ToolStrip_instr.PerformClick()
+            Assert.True(Appears("manual-shown"))
         End Using
     End Sub
 

@@ -45,20 +45,22 @@ Friend Module Harness
         Stopping = Nothing
     End Function
 
-    ' Closes the open message box and gives its text; Nothing while none is open.
-    Function CloseMessageBox() As String
+    ' Closes the open message box, or presses its button Answer, and gives its text; Nothing while
+    ' none is open.
+    Function CloseMessageBox(Optional ByVal Answer As String = Nothing) As String
         For Each Open As Form In Application.OpenForms
             If Open.GetType().Name = "MessageBoxForm" Then
                 Dim Text As String = Open.GetType().GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(Open)
-                Open.Close()
+                If Answer Is Nothing Then Open.Close() Else Open.Controls.OfType(Of Button).First(Function(Button) Button.Text = Answer).PerformClick()
                 Return Text
             End If
         Next
         Return Nothing
     End Function
 
-    ' Fills in the open file dialog's name box with FileName and presses its Save or Open button.
-    Function AnswerFileDialog(ByVal FileName As String) As Boolean
+    ' Fills in the open file dialog's name box with FileName and presses its Save or Open button,
+    ' or with no FileName presses Cancel. Listed gets the names the dialog shows.
+    Function AnswerFileDialog(ByVal FileName As String, Optional ByRef Listed As String() = Nothing) As Boolean
         For Each Open As Form In Application.OpenForms
             If Open.GetType().Name = "DialogForm" Then
                 Dim Controls As New List(Of Control) From {Open}
@@ -66,10 +68,29 @@ Friend Module Harness
                     If Index >= Controls.Count Then Exit For
                     Controls.AddRange(Controls(Index).Controls.Cast(Of Control))
                 Next
+                Listed = Controls.OfType(Of ListView).First().Items.Cast(Of ListViewItem).Select(Function(Item) Item.Text).ToArray()
+                If FileName Is Nothing Then Return Click(Controls.OfType(Of Button).First(Function(Button) Button.Text = "Cancel"))
                 Controls.OfType(Of ComboBox).First(Function(Box) Box.DropDownStyle = ComboBoxStyle.DropDown).Text = FileName
                 Controls.OfType(Of Button).First(Function(Button) Button.Text = "Save" Or Button.Text = "Open").PerformClick()
                 Return True
             End If
+        Next
+        Return False
+    End Function
+
+    ' Writes a program at Path that creates the file Marker in the working folder when it runs.
+    Function WriteProgram(ByVal Path As String, ByVal Marker As String) As String
+        IO.File.WriteAllText(Path, "#!/bin/sh" & vbLf & "touch '" & IO.Path.GetFullPath(Marker) & "'" & vbLf)
+        Process.Start("chmod", "+x """ & Path & """").WaitForExit()
+        IO.File.Delete(Marker)
+        Return IO.Path.GetFullPath(Path)
+    End Function
+
+    ' Whether the file FileName appears within a few seconds.
+    Function Appears(ByVal FileName As String) As Boolean
+        For Wait As Integer = 1 To 100
+            If IO.File.Exists(FileName) Then Return True
+            Threading.Thread.Sleep(50)
         Next
         Return False
     End Function
@@ -87,10 +108,7 @@ Friend Module Harness
     ' Links the unit stand-in, keeping its block in Memory, as COM3 in the working directory.
     Function StartUnit(ByVal Memory As String) As Process
         Dim Unit As Process = Process.Start("socat", "PTY,link=COM3,raw,echo=0 EXEC:""mono " & IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "GyroUnit.exe") & " " & Memory & """")
-        For Wait As Integer = 1 To 100
-            If IO.File.Exists("COM3") Then Exit For
-            Threading.Thread.Sleep(50)
-        Next
+        Appears("COM3")
         Return Unit
     End Function
 

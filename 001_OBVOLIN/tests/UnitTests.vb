@@ -48,6 +48,51 @@ Public Class UnitTests
         Assert.Equal("Read OK! 60", EditAndPress("12", Function(Form) Form.Read_Btn))
     End Sub
 
+    ' Clean asks first: No leaves the unit alone; Yes writes the block with Empty cleared, ends the
+    ' polling without the unplug warning, and the next Update opens the Former folder.
+    <Fact>
+    Public Sub CleanClearsTheUnitAndUpdateOffersFormerVersions()
+        Dim Block(119) As Byte
+        Block(52) = 31
+        Block(55) = 1
+        Block(119) = 32
+        IO.File.WriteAllBytes("unit.bin", Block)
+        IO.File.WriteAllText("C:/My_setting/3GX/MiteTor/Update/Former/former.exe", "")
+        Dim Unit As Process = StartUnit("unit.bin")
+        Dim Form As Form2 = NewForm2(2)
+        Dim Asked As String = Nothing, Warning As String = Nothing
+        Dim Listed() As String = Nothing
+        Dim Polls As Integer
+        Dim StaysOpen As Boolean
+        Dim Done As Boolean = RunSteps(30, Function() Form.Clean.Enabled AndAlso Click(Form.Clean),
+                                       Function()
+                                           Asked = CloseMessageBox("No")
+                                           Return Asked IsNot Nothing
+                                       End Function,
+                                       Function()
+                                           Polls += 1
+                                           Return Polls > 20
+                                       End Function,
+                                       Function() IO.File.ReadAllBytes("unit.bin").SequenceEqual(Block) AndAlso Click(Form.Clean),
+                                       Function() CloseMessageBox("Yes") IsNot Nothing,
+                                       Function() IO.File.ReadAllBytes("unit.bin")(55) = 0 AndAlso Not Form.down_grade AndAlso Not Form.down_chk_2,
+                                       Function()
+                                           Warning = CloseMessageBox()
+                                           Return Click(Form.Update_Btn)
+                                       End Function,
+                                       Function() AnswerFileDialog(Nothing, Listed),
+                                       Function()
+                                           StaysOpen = Form.Visible
+                                           Return StopPolling(Form)
+                                       End Function)
+        StopUnit(Unit, Form)
+        Assert.True(Done)
+        Assert.Equal(Form.Clean_MSG, Asked)
+        Assert.Null(Warning)
+        Assert.Equal({"former.exe"}, Listed)
+        Assert.True(StaysOpen)
+    End Sub
+
     <Fact>
     Public Sub BlockWithAWrongChecksumIsNotShown()
         Dim Block(119) As Byte

@@ -28,8 +28,9 @@ Namespace UltraWinTabControl
 			If Not AllTabs.Exists(Function(Tab) Tab.Page Is e.Control) Then AllTabs.Add(New UltraTab(Me, CType(e.Control, TabPage)))
 		End Sub
 
-		Protected Overrides Sub OnSelecting(ByVal e As TabControlCancelEventArgs)
-			MyBase.OnSelecting(e)
+		' Raised while the tab being left is still the active one.
+		Protected Overrides Sub OnDeselecting(ByVal e As TabControlCancelEventArgs)
+			MyBase.OnDeselecting(e)
 			RaiseEvent ActiveTabChanging(Me, New ActiveTabChangingEventArgs())
 		End Sub
 
