@@ -9,8 +9,9 @@ Friend Class dSelectDevice
 	End Sub
 	
 	Private Sub C_Select_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles C_Select.Click
-		' Index 0 is the auto-detect entry, which load always adds first.
-		If Cm_DevList.SelectedIndex = 0 Then
+		' Index 0 is the auto-detect entry, which load always adds first. With no entry chosen
+		' (index -1) the device is auto-detected too.
+		If Cm_DevList.SelectedIndex <= 0 Then
 			PicComms.PicBootS.DeviceMode = 0
 		Else
 			PicComms.PicBootS.DeviceMode = 1

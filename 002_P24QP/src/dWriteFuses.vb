@@ -38,7 +38,9 @@ Friend Class dWriteFuses
 		Dim ConfigByte As Byte
 		
 		Address = GetItemData(C_ConfigBytes, C_ConfigBytes.SelectedIndex)
-		' Typed input keeps at most two hex digits, so for example "F3" gives 243.
+		' Typed input keeps at most two hex digits, the last two, so for example "F3" gives 243.
+		' Pasted text is held to the same rule here.
+		Text1.Text = Strings.Right(Text1.Text, 2)
 		ConfigByte = CByte(Val("&H" & Text1.Text))
 		ConfigReg = PicComms.WriteConfig(Address, ConfigByte)
 		If ConfigReg < 0 Then Exit Sub

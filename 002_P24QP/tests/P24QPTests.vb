@@ -29,6 +29,11 @@ Public Class P24QPTests
 			Assert.Equal("PIC18F252", PicComms.PicBootS.DeviceName)
 			Assert.Equal("1088", PicComms.PicBootS.DeviceCode)
 		End Using
+		Using Dialog As New dSelectDevice()
+			Dialog.Show()
+			Dialog.C_Select.PerformClick()
+			Assert.Equal(0, PicComms.PicBootS.DeviceMode)
+		End Using
 	End Sub
 
 	<Fact>
@@ -38,8 +43,10 @@ Public Class P24QPTests
 			Using Fuses As dWriteFuses = NewFuseDialog()
 				Fuses.C_ConfigBytes.SelectedIndex = 1
 				Assert.Equal("22", Fuses.Text1.Text)
-				Fuses.Text1.Text = "F3"
+				Fuses.Text1.SelectAll()
+				Fuses.Text1.Paste("1F3")
 				Fuses.SendButton.PerformClick()
+				Assert.Equal("F3", Fuses.Text1.Text)
 				Fuses.C_ConfigBytes.SelectedIndex = 0
 				Assert.Equal("FF", Fuses.Text1.Text)
 				Fuses.C_ConfigBytes.SelectedIndex = 1
