@@ -256,9 +256,7 @@ Partial Public Class Form2
         Tip_Back = My.Resources.En.Tip_Back
         Tip_Roll_EXP_Level = My.Resources.En.Tip_Roll_EXP_Level
         Tip_Bell_Delay = My.Resources.En.Tip_Bell_Delay
-        ' Tip_Piro_Opt reads the Tip_Flight_Style resource, the same one assigned to
-        ' Tip_Flight_Style below, so both fields hold the same text.
-        Tip_Piro_Opt = My.Resources.En.Tip_Flight_Style
+        Tip_Piro_Opt = My.Resources.En.Tip_Piro_Opt
 
         Tip_Bell_Delay_Flg = My.Resources.En.Tip_Bell_Delay_Flg
         Tip_PB_3 = My.Resources.En.Tip_PB_3

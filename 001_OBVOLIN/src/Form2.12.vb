@@ -264,7 +264,7 @@ Partial Public Class Form2
         Tip_Back = My.Resources.CH.Tip_Back
         Tip_Roll_EXP_Level = My.Resources.CH.Tip_Roll_EXP_Level
         Tip_Bell_Delay = My.Resources.CH.Tip_Bell_Delay
-        Tip_Piro_Opt = My.Resources.CH.Tip_Flight_Style
+        Tip_Piro_Opt = My.Resources.CH.Tip_Piro_Opt
         Tip_Bell_Delay_Flg = My.Resources.CH.Tip_Bell_Delay_Flg
         Tip_PB_3 = My.Resources.CH.Tip_PB_3
         Tip_Flight_Style = My.Resources.CH.Tip_Flight_Style

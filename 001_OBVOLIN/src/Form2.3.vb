@@ -139,7 +139,9 @@ Partial Public Class Form2
         ToolStrip_txtStatus.Image = My.Resources._3GX_c
         Try
             ' Only the first FTDI device (index 0) is tried. Its handle is used just to look up
-            ' the COM number and is closed before SerialPort opens the same device.
+            ' the COM number and is closed before SerialPort opens the same device. A link counts
+            ' only while the device is found and its port opens.
+            check_USB = False
             status = FT_Open(0, m_hPort)
             If status.ToString = "FT_OK" Then
                 check_USB = True
@@ -153,6 +155,9 @@ Partial Public Class Form2
                     mParity = Parity.None
                     mDataBit = 8
                     mStopbit = StopBits.One
+                    ' A port still open from an earlier link is closed first, so the device is
+                    ' held once.
+                    rs232close()
                     RS232 = New SerialPort(mPortName, mBaudRate, mParity, mDataBit, mStopbit)
                     RS232.Encoding = System.Text.Encoding.ASCII
                     If RS232.IsOpen = False Then
@@ -160,6 +165,7 @@ Partial Public Class Form2
                     Else : End
                     End If
                 Catch ex As Exception
+                    check_USB = False
                 End Try
 
                 Timer1.Enabled = False
@@ -168,7 +174,8 @@ Partial Public Class Form2
             MsgBox(ex.Message)
         End Try
 
-        ' check_BT is never set in this file, so here a link means FT_Open succeeded.
+        ' check_BT is never set in this file, so here a link means FT_Open succeeded and the port
+        ' opened.
         If check_BT = True Or check_USB = True Then
             P6box_flg = True
             User_Change_Data_Flg = False
@@ -209,10 +216,10 @@ Partial Public Class Form2
                 check_BT = False
                 check_USB = False
 
+                ' With no device found, the flags are cleared and the port is released. The
+                ' connect is tried again when Timer1, which Timer1_Tick enables after every
+                ' connect, next ticks.
                 RS232.Dispose()
-                ' With no device found, the flags are cleared and the connect is retried at once
-                ' by calling itself.
-                Call connectBtn_Click(sender, e)
             Catch ex As Exception
             End Try
         End If
@@ -264,9 +271,9 @@ Partial Public Class Form2
                 aryData(1) = RS232.ReadChar()
                 aryData(2) = RS232.ReadChar()
                 ' After '#', the frame must carry &H44 then &H41. A mismatch, or a checksum
-                ' mismatch, hands reading over to a nested call of rec_data.
+                ' mismatch, drops the frame and goes back to hunting for the next '#'.
                 If aryData(1) <> &H44 Or aryData(2) <> &H41 Then
-                    rec_data()
+                    Continue While
                 End If
                 RS232.ReadTimeout = 6000
 
@@ -296,7 +303,7 @@ Partial Public Class Form2
                 Checksum = Checksum And &HFF
 
                 If Checksum <> aryData(36) Then
-                    rec_data()
+                    Continue While
                 End If
                 ' Byte 10 is the firmware version in tenths: 12 shows as "1.2".
                 Version.Text = CSng(aryData(10) / 10).ToString()
@@ -537,12 +544,14 @@ Partial Public Class Form2
         TimeDelay(10)
         Do
             ' Only this first handshake has a 6 second (maxWait) limit. On expiry the port is
-            ' closed and both send buttons are disabled.
+            ' closed and both send buttons are disabled. A character is read only once one has
+            ' arrived, so a silent device cannot hold the loop past that limit.
             If (Environment.TickCount - TimeOutTimer) / 1000 > maxWait Then
                 rs232close() : Apply.Enabled = False : rec_setting.Enabled = False
                 Exit Sub
             End If
-            G_char = RS232.ReadChar() : Windows.Forms.Application.DoEvents()
+            If RS232.BytesToRead > 0 Then G_char = RS232.ReadChar()
+            Windows.Forms.Application.DoEvents()
         Loop Until Chr(G_char) = "G"
         ' The sequence is '$' then wait for 'G', then '#', then 'R'. Any reply to 'R' is echoed
         ' into TextBox1.
@@ -618,6 +627,7 @@ Partial Public Class Form2
             End If
             Call Textbox1New()
         Catch ex As Exception
+            TextBox1.Text = TextBox1.Text + "Fail..." + vbCrLf
             Exit Sub
         End Try
         connectBtn.Focus()

@@ -85,10 +85,12 @@ Partial Public Class Form2
                         My.Application.DoEvents()
                     Next
                 Catch ex As Exception
-                    ' With the port still open, the partial buffer goes on to the checksum test.
+                    ' With the port still open, a block cut short is dropped and the next pass
+                    ' asks again.
                     If Not RS232.IsOpen Then
                         Exit While
                     End If
+                    Continue While
                 End Try
                 Dim uc_bSum As Byte = rec_msg_byte(rec_msg_byte.Length - 1)
                 Dim uc_chk_sum As ULong = 0
@@ -122,14 +124,17 @@ Partial Public Class Form2
 
 
                         ' This call clamps Yaw_Gain, Yaw_Dly and Yaw_RLimit, and scales Roll_Gain
-                        ' and Ele_Gain, inside _Data_Str itself. Until the next block is unpacked,
-                        ' those fields hold display values rather than the values read from the
-                        ' unit.
+                        ' and Ele_Gain, inside _Data_Str itself. The block as read is put back
+                        ' after it, so a write sends the unit's own values and not these display
+                        ' values.
+                        Dim read_Data_Str As Data_Str = _Data_Str
                         Show_Joystick_And_Setting()
+                        _Data_Str = read_Data_Str
 
                         ' While the user has unsaved edits, the settings fields are not
-                        ' overwritten by each poll.
-                        If User_Change_Data_Flg = 0 Then
+                        ' overwritten by each poll. After a Read click they are shown below,
+                        ' with the confirmation.
+                        If User_Change_Data_Flg = 0 And Not Read_Btn_Click Then
                             FoneBlack()
                             show_setting()
                         End If
@@ -178,9 +183,8 @@ Partial Public Class Form2
 
                                 Main_rmp.Text = ""
                                 ' A non-numeric gear rate, or a rate of 0 (the quotient is
-                                ' infinite and CInt throws), lands here. Continue While also skips
-                                ' the write step for this pass.
-                                Continue While
+                                ' infinite and CInt throws), lands here. The write step below
+                                ' still runs.
                             End Try
 
                         End If
@@ -195,9 +199,13 @@ Partial Public Class Form2
                 ' _Data_Str holds at that point.
                 If send_flg Then
 
-                    ' If any text fails to parse, this shows a message and returns. Fields set
-                    ' before the failing one keep their new values, and the write still proceeds.
-                    Collect_User_Data()
+                    ' If any text fails to parse, this shows a message and returns False. Nothing
+                    ' is then written, a Clean request included, and the edits stay for the user
+                    ' to mend.
+                    If Not Collect_User_Data() Then
+                        send_flg = 0 : down_grade = False : clean_flg = False
+                        Continue While
+                    End If
                     ' On the downgrade path the Empty field is zeroed. After the write, the whole
                     ' polling loop ends.
                     If down_grade Then
@@ -280,8 +288,8 @@ Partial Public Class Form2
                     Read_Btn_Click = False
                     send_flg = 0
                     If down_grade = False Then
-                        ' Success is judged on the first acknowledgement character only.
-                        If rec_str2(0) = "O" Then
+                        ' Success needs the whole acknowledgement, "OK".
+                        If rec_str2(0) = "O" And rec_str2(1) = "K" Then
 
                             MsgBox("Write OK!")
                         Else
@@ -646,7 +654,7 @@ Partial Public Class Form2
 
     End Sub
 
-    Public Sub Collect_User_Data()
+    Public Function Collect_User_Data() As Boolean
         Try
 
 
@@ -686,11 +694,12 @@ Partial Public Class Form2
 
             End If
             _Data_Str.Garbage_01 = 1
+            Collect_User_Data = True
         Catch ex As Exception
             MsgBox("Please, Check All Data.")
-            Exit Sub
+            Exit Function
         End Try
-    End Sub
+    End Function
 
     Public Sub Select_Heli_Type()
     End Sub

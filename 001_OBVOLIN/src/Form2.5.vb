@@ -295,7 +295,7 @@ Partial Public Class Form2
             alarm_Roll_Cmd.Visible = False
         End If
         Try
-            Dim temp As Int16
+            Dim temp As Double
             temp = Int(Roll_Cmd.Text)
             If temp < 0 Or temp > 100 Then
                 ErrorProvider1.SetError(Roll_Cmd, "Over Range.")
@@ -327,7 +327,7 @@ Partial Public Class Form2
             alarm_Cyclic_Pump.Visible = False
         End If
         Try
-            Dim temp As Int16
+            Dim temp As Double
             temp = Int(Cyclic_Pump.Text)
             If temp < 0 Or temp > 100 Then
                 ErrorProvider1.SetError(Cyclic_Pump, "Over Range.")
@@ -358,7 +358,7 @@ Partial Public Class Form2
             alarm_Pit_Pump.Visible = False
         End If
         Try
-            Dim temp As Int16
+            Dim temp As Double
             temp = Int(Pit_Pump.Text)
             If temp < 0 Or temp > 100 Then
                 ErrorProvider1.SetError(Pit_Pump, "Over Range.")
@@ -389,7 +389,7 @@ Partial Public Class Form2
             alarm_Ale_Comp.Visible = False
         End If
         Try
-            Dim temp As Int16
+            Dim temp As Double
             temp = Int(Ale_Comp.Text)
             If temp < 0 Or temp > 100 Then
                 ErrorProvider1.SetError(Ale_Comp, "Over Range.")
@@ -420,7 +420,7 @@ Partial Public Class Form2
             alarm_Ele_Comp.Visible = False
         End If
         Try
-            Dim temp As Int16
+            Dim temp As Double
             temp = Int(Ele_Comp.Text)
             If temp < 0 Or temp > 100 Then
                 ErrorProvider1.SetError(Ele_Comp, "Over Range.")
@@ -451,7 +451,7 @@ Partial Public Class Form2
             alarm_Ele_Cmd.Visible = False
         End If
         Try
-            Dim temp As Int16
+            Dim temp As Double
             temp = Int(Ele_Cmd.Text)
             If temp < 0 Or temp > 100 Then
                 ErrorProvider1.SetError(Ele_Cmd, "Over Range.")
@@ -482,7 +482,7 @@ Partial Public Class Form2
             alarm_Cyclic_Soft.Visible = False
         End If
         Try
-            Dim temp As Int16
+            Dim temp As Double
             temp = Int(Cyclic_Soft.Text)
             If temp < 0 Or temp > 100 Then
                 ErrorProvider1.SetError(Cyclic_Soft, "Over Range.")
@@ -513,7 +513,7 @@ Partial Public Class Form2
             alarm_Pit_Soft.Visible = False
         End If
         Try
-            Dim temp As Int16
+            Dim temp As Double
             temp = Int(Pit_Soft.Text)
             If temp < 0 Or temp > 100 Then
                 ErrorProvider1.SetError(Pit_Soft, "Over Range.")
@@ -545,7 +545,7 @@ Partial Public Class Form2
         End If
 
         Try
-            Dim temp As Int16
+            Dim temp As Double
             temp = Int(Yaw_D.Text)
             ' Yaw_D accepts 60–100 instead of 0–100. The value 110 is the off marker: it clears
             ' the error, disables the box and slider and shows Label14. Nothing in this handler

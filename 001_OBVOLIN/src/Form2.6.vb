@@ -99,7 +99,7 @@ Partial Public Class Form2
             ' Int rounds down before the range test, so "5.9" passes as 5 and "-0.5" fails as -1.
             ' Empty or non-numeric text makes Int throw. The empty catch then leaves the slider
             ' where it was, while the error set above stays shown.
-            Dim value As Int16 = Int(Roll_EXP_Level.Text)
+            Dim value As Double = Int(Roll_EXP_Level.Text)
             ' Roll_EXP_Level accepts 0 to 5, both ends inclusive.
             If value < 0 Or value > 5 Then
                 ErrorProvider1.SetError(Roll_EXP_Level, "Over Range.")
@@ -131,7 +131,7 @@ Partial Public Class Form2
             alarm_Yaw_cmd.Visible = False
         End If
         Try
-            Dim value As Int16 = Int(Yaw_Cmd.Text)
+            Dim value As Double = Int(Yaw_Cmd.Text)
             ' Yaw_Cmd accepts 30 to 100. Yaw_I uses the same bounds, and the other gains on this
             ' tab use 0 to 100.
             If value < 30 Or value > 100 Then
@@ -167,7 +167,7 @@ Partial Public Class Form2
             alarm_Yaw_P.Visible = False
         End If
         Try
-            Dim value As Int16 = Int(Yaw_P.Text)
+            Dim value As Double = Int(Yaw_P.Text)
             If value < 0 Or value > 100 Then
                 ErrorProvider1.SetError(Yaw_P, "Over Range.")
                 Apply.Enabled = False
@@ -196,7 +196,7 @@ Partial Public Class Form2
             alarm_Yaw_I.Visible = False
         End If
         Try
-            Dim value As Int16 = Int(Yaw_I.Text)
+            Dim value As Double = Int(Yaw_I.Text)
             If value < 30 Or value > 100 Then
                 ErrorProvider1.SetError(Yaw_I, "Over Range.")
                 Apply.Enabled = False
@@ -227,7 +227,7 @@ Partial Public Class Form2
             alarm_Rud_ACC.Visible = False
         End If
         Try
-            Dim value As Int16 = Int(Rud_ACC.Text)
+            Dim value As Double = Int(Rud_ACC.Text)
             If value < 0 Or value > 100 Then
                 ErrorProvider1.SetError(Rud_ACC, "Over Range.")
                 Apply.Enabled = False
@@ -258,7 +258,7 @@ Partial Public Class Form2
             alarm_RPM_Gain.Visible = False
         End If
         Try
-            Dim value As Int16 = Int(RPM_Gain.Text)
+            Dim value As Double = Int(RPM_Gain.Text)
             If value < 0 Or value > 100 Then
                 ErrorProvider1.SetError(RPM_Gain, "Over Range.")
                 Apply.Enabled = False
@@ -307,7 +307,7 @@ Partial Public Class Form2
             alarm_Ale_Outring.Visible = False
         End If
         Try
-            Dim value As Int16 = Int(Ale_Outring.Text)
+            Dim value As Double = Int(Ale_Outring.Text)
             If value < 0 Or value > 100 Then
                 ErrorProvider1.SetError(Ale_Outring, "Over Range.")
                 Apply.Enabled = False
@@ -340,7 +340,7 @@ Partial Public Class Form2
             alarm_Ele_Outring.Visible = False
         End If
         Try
-            Dim value As Int16 = Int(Ele_Outring.Text)
+            Dim value As Double = Int(Ele_Outring.Text)
             If value < 0 Or value > 100 Then
                 ErrorProvider1.SetError(Ele_Outring, "Over Range.")
                 Apply.Enabled = False
@@ -372,7 +372,7 @@ Partial Public Class Form2
             alarm_Back.Visible = False
         End If
         Try
-            Dim value As Int16 = Int(Back.Text)
+            Dim value As Double = Int(Back.Text)
             If value < 0 Or value > 100 Then
                 ErrorProvider1.SetError(Back, "Over Range.")
                 Apply.Enabled = False
@@ -401,7 +401,7 @@ Partial Public Class Form2
             alarm_Piro_Opt.Visible = False
         End If
         Try
-            Dim value As Int16 = Int(Piro_Opt.Text)
+            Dim value As Double = Int(Piro_Opt.Text)
             If value < 0 Or value > 100 Then
                 ErrorProvider1.SetError(Piro_Opt, "Over Range.")
                 Apply.Enabled = False
@@ -410,9 +410,9 @@ Partial Public Class Form2
             Piro_Opt.ForeColor = Color.Red
             slide_Piro_Opt.Value = Int(Piro_Opt.Text)
         Catch ex As Exception
-            ' Leaving here means text that Int cannot convert, or a value too large for Int16,
-            ' never marks the settings as modified. This handler sets the dirty flag only after
-            ' the slider update succeeds.
+            ' Leaving here means text that Int cannot convert, or a value outside the slider's
+            ' range, never marks the settings as modified. This handler sets the dirty flag only
+            ' after the slider update succeeds.
             Exit Sub
         End Try
         User_Change_Data_Flg = True
@@ -433,7 +433,7 @@ Partial Public Class Form2
             alarm_Bell_Delay.Visible = False
         End If
         Try
-            Dim value As Int16 = Int(Bell_Delay.Text)
+            Dim value As Double = Int(Bell_Delay.Text)
             If value < 0 Or value > 100 Then
                 ErrorProvider1.SetError(Bell_Delay, "Over Range.")
                 Apply.Enabled = False
@@ -467,7 +467,7 @@ Partial Public Class Form2
 
         End If
         Try
-            Dim value As Int16 = Int(Piro_Flag.Text)
+            Dim value As Double = Int(Piro_Flag.Text)
             ' Only 0 and 1 are valid here. After Int, "1.4" also passes as 1 and drives the toggle
             ' like a plain 1.
             If value < 0 Or value > 1 Then
@@ -502,7 +502,7 @@ Partial Public Class Form2
 
         End If
         Try
-            Dim value As Int16 = Int(Bell_Delay_Flag.Text)
+            Dim value As Double = Int(Bell_Delay_Flag.Text)
             ' Same 0 to 1 rule as Piro_Flag. An out-of-range value still sets the error and
             ' disables Apply, but leaves the toggle unchanged.
             If value < 0 Or value > 1 Then

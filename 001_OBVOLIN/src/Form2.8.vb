@@ -485,8 +485,8 @@ Partial Public Class Form2
     Private Sub ToolStrip_Save_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStrip_Save.Click
 
         ' This copies the current controls into _Data_Str first, so the file gets what is on
-        ' screen.
-        Collect_User_Data()
+        ' screen. Text that does not parse stops the save after its message.
+        If Not Collect_User_Data() Then Exit Sub
 
         ' The array holds 26 entries, 0 to 25. Entries 23 and 25 are never set, and String +
         ' treats Nothing as empty, so those lines hold only ";". Every other line is one value

@@ -320,7 +320,7 @@ Partial Public Class Form2
         Tip_Back = My.Resources.TraditionalChineseResources.Tip_Back
         Tip_Roll_EXP_Level = My.Resources.TraditionalChineseResources.Tip_Roll_EXP_Level
         Tip_Bell_Delay = My.Resources.TraditionalChineseResources.Tip_Bell_Delay
-        Tip_Piro_Opt = My.Resources.TraditionalChineseResources.Tip_Flight_Style
+        Tip_Piro_Opt = My.Resources.TraditionalChineseResources.Tip_Piro_Opt
         Tip_Bell_Delay_Flg = My.Resources.TraditionalChineseResources.Tip_Bell_Delay_Flg
         Tip_PB_3 = My.Resources.TraditionalChineseResources.Tip_PB_3
         Tip_Flight_Style = My.Resources.TraditionalChineseResources.Tip_Flight_Style

@@ -100,7 +100,7 @@ Public Class Form2Tests
                     Box.Text = Value
                     Assert.Equal("", Form.ErrorProvider1.GetError(Box))
                 Next
-                For Each Value As Integer In {Range(1) - 1, Range(2) + 1}
+                For Each Value As Integer In {Range(1) - 1, Range(2) + 1, 70000}
                     Box.Text = Value
                     Assert.Equal("Over Range.", Form.ErrorProvider1.GetError(Box))
                 Next
@@ -187,6 +187,18 @@ Public Class Form2Tests
         Using Form As Form2 = NewForm2(2)
             Dim Saved As String = IO.Path.Combine(Environment.CurrentDirectory, "saved.txt")
             IO.File.Delete(Saved)
+            ' Text that is not a number stops the save at its message.
+            Form.Roll_Cmd.Text = "abc"
+            Dim Offered As Boolean
+            Dim Ticks As Integer
+            Assert.True(RunSteps(10, Function() Press(Form.ToolStrip_Save),
+                                 Function() CloseMessageBox() IsNot Nothing,
+                                 Function()
+                                     Offered = Offered Or AnswerFileDialog(Nothing)
+                                     Ticks += 1
+                                     Return Ticks > 20
+                                 End Function))
+            Assert.False(Offered)
             Form.Roll_Cmd.Text = "66"
             Assert.True(RunSteps(20, Function() Press(Form.ToolStrip_Save), Function() AnswerFileDialog(Saved)))
             Dim Lines() As String = IO.File.ReadAllLines(Saved)

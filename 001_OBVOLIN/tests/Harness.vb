@@ -16,7 +16,6 @@ Friend Module Harness
     Private Steps() As Func(Of Boolean) = {}
     Private Index As Integer
     Private Deadline As Date
-    Private Stopping As Form2
 
     Function RunSteps(ByVal Seconds As Integer, ByVal ParamArray NewSteps() As Func(Of Boolean)) As Boolean
         Steps = NewSteps
@@ -28,7 +27,6 @@ Friend Module Harness
             AddHandler Ticker.Tick, Sub()
                                         ' Past the deadline the last step (which ends the polling) runs at once.
                                         If Now > Deadline And Index < Steps.Length - 1 Then Index = Steps.Length - 1
-                                        If Stopping IsNot Nothing Then Stopping.update_noClick = True
                                         If Index <> Current Or Current >= Steps.Length Then Return
                                         Index = Current + 1
                                         If Not Steps(Current)() AndAlso Index = Current + 1 Then Index = Current
@@ -42,7 +40,6 @@ Friend Module Harness
         Loop
         RunSteps = Index >= Steps.Length And Now < Deadline
         Steps = New Func(Of Boolean)() {}
-        Stopping = Nothing
     End Function
 
     ' Closes the open message box, or presses its button Answer, and gives its text; Nothing while
@@ -112,13 +109,24 @@ Friend Module Harness
         Return Unit
     End Function
 
-    ' Ends the polling loops the way an unplugged cable does, without the warning (update_noClick
-    ' is set again for each loop as it returns), and returns.
+    ' Ends the polling loops the way an unplugged cable does, without the warning (down_grade,
+    ' which no loop clears as it returns, stands for a pending Clean), and returns.
     Function StopPolling(ByVal Form As Form2) As Boolean
-        Stopping = Form
-        Form.update_noClick = True
+        Form.down_grade = True
         CType(GetType(Form2).GetField("_RS232", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(Form), IO.Ports.SerialPort).Close()
         Return True
+    End Function
+
+    ' How many files this process holds open on the pseudo-terminal linked as COM3.
+    Function PortHandles() As Integer
+        Dim Target As String = Output("readlink", "COM3").Trim()
+        Return Output("ls", "-l /proc/" & Process.GetCurrentProcess().Id & "/fd").Split(vbLf).Count(Function(Line) Line.EndsWith("-> " & Target))
+    End Function
+
+    Function Output(ByVal Command As String, ByVal Arguments As String) As String
+        Dim Started As Process = Process.Start(New ProcessStartInfo(Command, Arguments) With {.UseShellExecute = False, .RedirectStandardOutput = True})
+        Output = Started.StandardOutput.ReadToEnd()
+        Started.WaitForExit()
     End Function
 
     Sub StopUnit(ByVal Unit As Process, ByVal Form As Form2)

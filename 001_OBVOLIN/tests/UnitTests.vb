@@ -41,11 +41,37 @@ Public Class UnitTests
     Public Sub ApplyWritesToTheUnit()
         Assert.Equal("Write OK! 66", EditAndPress("66", Function(Form) Form.Apply))
         Assert.Equal(66, IO.File.ReadAllBytes("unit.bin")(7))
+        ' The roll gain is written back as the unit gave it, not as shown.
+        Assert.Equal(100, BitConverter.ToUInt16(IO.File.ReadAllBytes("unit.bin"), 37))
+    End Sub
+
+    ' With a box edited, and with none ("60" is the unit's own value).
+    <Theory>
+    <InlineData("12")>
+    <InlineData("60")>
+    Public Sub ReadShowsTheUnitsValues(ByVal RollCommand As String)
+        Assert.Equal("Read OK! 60", EditAndPress(RollCommand, Function(Form) Form.Read_Btn))
     End Sub
 
     <Fact>
-    Public Sub ReadShowsTheUnitsValues()
-        Assert.Equal("Read OK! 60", EditAndPress("12", Function(Form) Form.Read_Btn))
+    Public Sub ApplyWithABoxThatIsNotANumberWritesNothing()
+        Dim Unit As Process = StartUnit("unit.bin")
+        Dim Form As Form2 = NewForm2(2)
+        Dim Messages As New List(Of String)
+        Assert.True(RunSteps(20, Function() Form.Version.Text = "3.1",
+                             Function()
+                                 Form.Roll_Cmd.Text = "abc"
+                                 Form.Back.Text = "60"
+                                 Return Click(Form.Apply)
+                             End Function,
+                             Function()
+                                 Messages.Add(CloseMessageBox())
+                                 Return Messages.Count > 40
+                             End Function,
+                             Function() StopPolling(Form)))
+        StopUnit(Unit, Form)
+        Assert.Equal({"Please, Check All Data."}, Messages.Where(Function(Text) Text IsNot Nothing))
+        Assert.False(IO.File.Exists("unit.bin"))
     End Sub
 
     ' Clean asks first: No leaves the unit alone; Yes writes the block with Empty cleared, ends the
@@ -93,20 +119,23 @@ Public Class UnitTests
         Assert.True(StaysOpen)
     End Sub
 
-    <Fact>
-    Public Sub BlockWithAWrongChecksumIsNotShown()
+    ' A block with a wrong checksum, and a unit that sends the header and then nothing.
+    <Theory>
+    <InlineData(120)>
+    <InlineData(0)>
+    Public Sub BlockWithAWrongChecksumIsNotShown(ByVal Length As Integer)
         Dim Block(119) As Byte
         Block(52) = 31
         Block(119) = 1
-        IO.File.WriteAllBytes("unit.bin", Block)
+        IO.File.WriteAllBytes("unit.bin", Block.Take(Length).ToArray())
         Dim Unit As Process = StartUnit("unit.bin")
         Dim Form As Form2 = NewForm2(2)
-        Dim Polls As Integer
-        Assert.True(RunSteps(20, Function() Form.ToolStrip_Status.Text = "Linking...",
-                             Function()
-                                 Polls += 1
-                                 Return Polls > 40
-                             End Function,
+        Dim Until As Date
+        Assert.True(RunSteps(20, Function()
+                                     Until = Now.AddSeconds(5)
+                                     Return Form.ToolStrip_Status.Text = "Linking..."
+                                 End Function,
+                             Function() Now > Until,
                              Function() StopPolling(Form)))
         StopUnit(Unit, Form)
         Assert.Equal("", Form.Version.Text)
@@ -119,10 +148,64 @@ Public Class UnitTests
         Dim Form As Form2 = NewForm2(2)
         Assert.True(RunSteps(30, Function() Form.Version.Text = "3.1",
                              Function() Process.Start("pkill", "-STOP -f ""^mono .*GyroUnit.exe""").WaitForExit(5000),
-                             Function() Form.link_chk_flg,
+                             Function() Form.ToolStrip_Status.Text = "Linking...",
                              Function() Process.Start("pkill", "-CONT -f ""^mono .*GyroUnit.exe""").WaitForExit(5000),
                              Function() Form.ToolStrip_Status.Text = "USB" AndAlso Not Form.link_chk_flg,
+                             Function() PortHandles() = 1,
                              Function() StopPolling(Form)))
         StopUnit(Unit, Form)
+    End Sub
+
+    ' Unplugged, the unit is warned of once, and linked again once it is back.
+    <Fact>
+    Public Sub AnUnpluggedUnitIsLinkedAgainWhenBack()
+        Dim Unit As Process = StartUnit("unit.bin")
+        Dim Form As Form2 = NewForm2(2)
+        Dim Messages As New List(Of String)
+        Assert.True(RunSteps(30, Function() Form.Version.Text = "3.1",
+                             Function() Process.Start("kill", Unit.Id.ToString()).WaitForExit(5000),
+                             Function()
+                                 Messages.Add(CloseMessageBox())
+                                 Return Messages.Count > 60 AndAlso Form.ToolStrip_Status.Text = "Check USB device"
+                             End Function,
+                             Function()
+                                 Unit = StartUnit("unit.bin")
+                                 Return True
+                             End Function,
+                             Function() Form.ToolStrip_Status.Text = "USB",
+                             Function() StopPolling(Form)))
+        StopUnit(Unit, Form)
+        Assert.Equal({"Do not unplug the device while 3GX program is running."}, Messages.Where(Function(Text) Text IsNot Nothing))
+    End Sub
+
+    ' A device whose port does not open is no link and brings no warning; the unit is linked once
+    ' its port opens.
+    <Fact>
+    Public Sub APortThatDoesNotOpenIsNoLink()
+        IO.File.WriteAllText("COM3", "")
+        Dim Form As Form2 = NewForm2(2)
+        Dim Unit As Process = Nothing
+        Dim Messages As New List(Of String)
+        Dim Status As String = Nothing, Linking As Boolean
+        Assert.True(RunSteps(20, Function()
+                                     Messages.Add(CloseMessageBox())
+                                     Status = Form.ToolStrip_Status.Text
+                                     Linking = Form.link_chk_flg
+                                     Return Messages.Count > 80
+                                 End Function,
+                             Function()
+                                 IO.File.Delete("COM3")
+                                 Unit = StartUnit("unit.bin")
+                                 Return True
+                             End Function,
+                             Function()
+                                 Messages.Add(CloseMessageBox())
+                                 Return Form.ToolStrip_Status.Text = "USB"
+                             End Function,
+                             Function() StopPolling(Form)))
+        StopUnit(Unit, Form)
+        Assert.Equal("Check USB device", Status)
+        Assert.True(Linking)
+        Assert.Empty(Messages.Where(Function(Text) Text IsNot Nothing))
     End Sub
 End Class
