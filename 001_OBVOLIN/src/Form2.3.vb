@@ -144,7 +144,6 @@ Partial Public Class Form2
             check_USB = False
             status = FT_Open(0, m_hPort)
             If status.ToString = "FT_OK" Then
-                check_USB = True
                 FT_GetComPortNumber(m_hPort, devID)
                 mPortName = ("COM" + devID.ToString())
                 FT_Close(m_hPort)
@@ -164,8 +163,8 @@ Partial Public Class Form2
                         RS232.Open()
                     Else : End
                     End If
+                    check_USB = True
                 Catch ex As Exception
-                    check_USB = False
                 End Try
 
                 Timer1.Enabled = False
