@@ -26,9 +26,7 @@ Friend Class dSelectDevice
 		System.Windows.Forms.Application.DoEvents()
 		Cm_DevList.Items.Clear()
 		Cm_DevList.Items.Add("Auto Detect Device")
-		Dim DeviceName As Object
 		Dim DeviceIndex As Object = 1
-		Dim DeviceListN As Object
 		Dim CurrentDevice As Object
 		Dim DevListFreeIndex As Object
         ' Each key in this range is one device slot in the DEVICELIST settings.

@@ -21,19 +21,15 @@ Friend Class dWriteFuses
 	End Sub
 	
 	Private Sub dWriteFuses_FormClosing(ByVal eventSender As Object, ByVal eventArgs As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-		Dim Cancel As Boolean = eventArgs.Cancel
-		Dim UnloadMode As System.Windows.Forms.CloseReason = eventArgs.CloseReason
 		' Closing by the user only hides the form, so the same instance and its selection are
 		' reused. Other close reasons let it close.
-		If UnloadMode = System.Windows.Forms.CloseReason.UserClosing Then
-			Cancel = True
+		If eventArgs.CloseReason = System.Windows.Forms.CloseReason.UserClosing Then
+			eventArgs.Cancel = True
 			Me.Hide()
 		End If
-		eventArgs.Cancel = Cancel
 	End Sub
 	
 	Private Sub SendButton_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles SendButton.Click
-		Dim ConfigReg As Integer
 		Dim Address As Integer
 		Dim ConfigByte As Byte
 		
@@ -42,17 +38,12 @@ Friend Class dWriteFuses
 		' Pasted text is held to the same rule here.
 		Text1.Text = Strings.Right(Text1.Text, 2)
 		ConfigByte = CByte(Val("&H" & Text1.Text))
-		ConfigReg = PicComms.WriteConfig(Address, ConfigByte)
-		If ConfigReg < 0 Then Exit Sub
+		PicComms.WriteConfig(Address, ConfigByte)
 	End Sub
 	
 	Private Sub Text1_KeyPress(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.KeyPressEventArgs) Handles Text1.KeyPress
 		Dim KeyAscii As Short = Asc(eventArgs.KeyChar)
-		Dim CursorPosition As Integer
-		Dim PreviousText As String
 		Dim KeyPressOkay As Boolean
-		PreviousText = Text1.Text
-		CursorPosition = Text1.SelectionStart
 		KeyPressOkay = KeyAscii >= Asc("0") And KeyAscii <= Asc("9")
 		KeyPressOkay = KeyPressOkay Or (KeyAscii >= Asc("A") And KeyAscii <= Asc("F"))
 		KeyPressOkay = KeyPressOkay Or (KeyAscii >= Asc("a") And KeyAscii <= Asc("f"))
