@@ -1,7 +1,7 @@
 Module FileAccess
 	' Reads Key from Section of the program's settings file (INI form: [SECTION], key=value, beside
 	' the program). A key that is not there reads as an empty string.
-	Public Function GetSetting_Renamed(ByVal Section As String, ByVal Key As String) As String
+	Public Function GetSetting(ByVal Section As String, ByVal Key As String) As String
 		Dim InSection As Boolean
 		For Each Line As String In System.IO.File.ReadAllLines(System.IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "P24QP.ini"))
 			Line = Trim(Line)

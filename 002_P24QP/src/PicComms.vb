@@ -45,7 +45,7 @@ Module PicComms
 		AddEscaped(Packet, CByte((256 - (Sum And &HFF)) And &HFF))
 		Packet.Add(ETX)
 		Try
-			Using Port As New System.IO.Ports.SerialPort(FileAccess.GetSetting_Renamed("COMM", "PORT"), CInt(FileAccess.GetSetting_Renamed("COMM", "BAUD")))
+			Using Port As New System.IO.Ports.SerialPort(FileAccess.GetSetting("COMM", "PORT"), CInt(FileAccess.GetSetting("COMM", "BAUD")))
 				Port.ReadTimeout = 1000
 				Port.Open()
 				Port.Write(Packet.ToArray(), 0, Packet.Count)

@@ -31,7 +31,7 @@ Friend Class dSelectDevice
 		Dim DevListFreeIndex As Object
         ' Each key in this range is one device slot in the DEVICELIST settings.
         For DevListFreeIndex = 1024 To 8196 Step 1
-            CurrentDevice = FileAccess.GetSetting_Renamed("DEVICELIST", CStr(DevListFreeIndex))
+            CurrentDevice = FileAccess.GetSetting("DEVICELIST", CStr(DevListFreeIndex))
             ' StrComp is nonzero for any non-empty value, so empty slots are skipped.
             If StrComp(CurrentDevice, "") Then
                 Cm_DevList.Items.Add(CurrentDevice)

@@ -8,7 +8,7 @@ Public Class P24QPTests
 
 	' Links the device stand-in to the settings file's port through a pseudo-terminal.
 	Private Shared Function StartDevice() As Process
-		Dim Port As String = P24QP.FileAccess.GetSetting_Renamed("COMM", "PORT")
+		Dim Port As String = P24QP.FileAccess.GetSetting("COMM", "PORT")
 		Dim Device As Process = Process.Start("socat", "PTY,link=" & Port & ",raw,echo=0 EXEC:""mono " & IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "PicBootDevice.exe") & """")
 		For Wait As Integer = 1 To 100
 			If IO.File.Exists(Port) Then Exit For
@@ -86,9 +86,9 @@ Public Class P24QPTests
 
 	<Fact>
 	Public Sub SettingsReaderFindsKeysInTheirSectionOnly()
-		Assert.Equal("PIC18F452", P24QP.FileAccess.GetSetting_Renamed("DEVICELIST", "1056"))
-		Assert.Equal("COM7", P24QP.FileAccess.GetSetting_Renamed("comm", "PORT"))
-		Assert.Equal("", P24QP.FileAccess.GetSetting_Renamed("COMM", "1056"))
-		Assert.Equal("", P24QP.FileAccess.GetSetting_Renamed("DEVICELIST", "1057"))
+		Assert.Equal("PIC18F452", P24QP.FileAccess.GetSetting("DEVICELIST", "1056"))
+		Assert.Equal("COM7", P24QP.FileAccess.GetSetting("comm", "PORT"))
+		Assert.Equal("", P24QP.FileAccess.GetSetting("COMM", "1056"))
+		Assert.Equal("", P24QP.FileAccess.GetSetting("DEVICELIST", "1057"))
 	End Sub
 End Class
