@@ -120,7 +120,7 @@ Partial Public Class Form2
         Roll_EXP_Level.Text = Int(slide_Roll_EXP_Level.Value)
     End Sub
 
-    Private Sub P1_t19_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Yaw_Cmd.TextChanged
+    Private Sub Yaw_Cmd_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Yaw_Cmd.TextChanged
         User_Change_Data_Flg = True
         If Not IsNumeric(Yaw_Cmd.Text) Then
             ErrorProvider1.SetError(Yaw_Cmd, "Not a numeric value.")
@@ -146,7 +146,7 @@ Partial Public Class Form2
 
 
     End Sub
-    Private Sub slide15_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles slide_Yaw_Cmd.ValueChanged
+    Private Sub slide_Yaw_Cmd_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles slide_Yaw_Cmd.ValueChanged
         User_Change_Data_Flg = True
         Yaw_Cmd.ForeColor = Color.Red
 
@@ -156,7 +156,7 @@ Partial Public Class Form2
 
     End Sub
 
-    Private Sub P1_t20_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Yaw_P.TextChanged
+    Private Sub Yaw_P_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Yaw_P.TextChanged
         User_Change_Data_Flg = True
         If Not IsNumeric(Yaw_P.Text) Then
             ErrorProvider1.SetError(Yaw_P, "Not a numeric value.")
@@ -179,13 +179,13 @@ Partial Public Class Form2
         End Try
 
     End Sub
-    Private Sub slide28_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles slide_Yaw_P.ValueChanged
+    Private Sub slide_Yaw_P_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles slide_Yaw_P.ValueChanged
         User_Change_Data_Flg = True
         Yaw_P.ForeColor = Color.Red
         Yaw_P.Text = Int(slide_Yaw_P.Value)
     End Sub
 
-    Private Sub P1_t21_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Yaw_I.TextChanged
+    Private Sub Yaw_I_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Yaw_I.TextChanged
         User_Change_Data_Flg = True
         If Not IsNumeric(Yaw_I.Text) Then
             ErrorProvider1.SetError(Yaw_I, "Not a numeric value.")
@@ -209,14 +209,14 @@ Partial Public Class Form2
 
 
     End Sub
-    Private Sub slide29_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles slide_Yaw_I.ValueChanged
+    Private Sub slide_Yaw_I_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles slide_Yaw_I.ValueChanged
         User_Change_Data_Flg = True
         Yaw_I.ForeColor = Color.Red
         Yaw_I.Text = Int(slide_Yaw_I.Value)
 
     End Sub
 
-    Private Sub P1_t24_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Rud_ACC.TextChanged
+    Private Sub Rud_ACC_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Rud_ACC.TextChanged
         User_Change_Data_Flg = True
         If Not IsNumeric(Rud_ACC.Text) Then
             ErrorProvider1.SetError(Rud_ACC, "Not a numeric value.")
@@ -239,7 +239,7 @@ Partial Public Class Form2
         End Try
 
     End Sub
-    Private Sub slide27_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles slide_Rud_ACC.ValueChanged
+    Private Sub slide_Rud_ACC_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles slide_Rud_ACC.ValueChanged
         User_Change_Data_Flg = True
         Rud_ACC.ForeColor = Color.Red
         Rud_ACC.Text = Int(slide_Rud_ACC.Value)
@@ -296,7 +296,7 @@ Partial Public Class Form2
 
     End Sub
 
-    Private Sub P1_t07_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Ale_Outring.TextChanged
+    Private Sub Ale_Outring_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Ale_Outring.TextChanged
         User_Change_Data_Flg = True
         If Not IsNumeric(Ale_Outring.Text) Then
             ErrorProvider1.SetError(Ale_Outring, "Not a numeric value.")
@@ -322,14 +322,14 @@ Partial Public Class Form2
         End Try
 
     End Sub
-    Private Sub slide16_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles slide_Ale_Outring.ValueChanged
+    Private Sub slide_Ale_Outring_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles slide_Ale_Outring.ValueChanged
         User_Change_Data_Flg = True
         Ale_Outring.ForeColor = Color.Red
         Ale_Outring.Text = Int(slide_Ale_Outring.Value)
 
     End Sub
 
-    Private Sub P1_t08_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Ele_Outring.TextChanged
+    Private Sub Ele_Outring_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Ele_Outring.TextChanged
         User_Change_Data_Flg = True
         If Not IsNumeric(Ele_Outring.Text) Then
             ErrorProvider1.SetError(Ele_Outring, "Not a numeric value.")
@@ -353,7 +353,7 @@ Partial Public Class Form2
         End Try
 
     End Sub
-    Private Sub slide17_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles slide_Ele_Outring.ValueChanged
+    Private Sub slide_Ele_Outring_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles slide_Ele_Outring.ValueChanged
         User_Change_Data_Flg = True
         Ele_Outring.ForeColor = Color.Red
         Ele_Outring.Text = Int(slide_Ele_Outring.Value)
@@ -361,7 +361,7 @@ Partial Public Class Form2
 
     End Sub
 
-    Private Sub P1_t05_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Back.TextChanged
+    Private Sub Back_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Back.TextChanged
         User_Change_Data_Flg = True
         If Not IsNumeric(Back.Text) Then
             ErrorProvider1.SetError(Back, "Not a numeric value.")
@@ -384,14 +384,14 @@ Partial Public Class Form2
         End Try
 
     End Sub
-    Private Sub slide34_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles slide_Back.ValueChanged
+    Private Sub slide_Back_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles slide_Back.ValueChanged
         User_Change_Data_Flg = True
         Back.ForeColor = Color.Red
         Back.Text = Int(slide_Back.Value)
 
 
     End Sub
-    Private Sub P1_t25_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Piro_Opt.TextChanged
+    Private Sub Piro_Opt_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Piro_Opt.TextChanged
         If Not IsNumeric(Piro_Opt.Text) Then
             ErrorProvider1.SetError(Piro_Opt, "Not a numeric value.")
             Apply.Enabled = False
@@ -417,12 +417,12 @@ Partial Public Class Form2
         End Try
         User_Change_Data_Flg = True
     End Sub
-    Private Sub slide33_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles slide_Piro_Opt.ValueChanged
+    Private Sub slide_Piro_Opt_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles slide_Piro_Opt.ValueChanged
         Piro_Opt.ForeColor = Color.Red
         Piro_Opt.Text = Int(slide_Piro_Opt.Value)
         User_Change_Data_Flg = True
     End Sub
-    Private Sub P1_t18_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Bell_Delay.TextChanged
+    Private Sub Bell_Delay_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Bell_Delay.TextChanged
         User_Change_Data_Flg = True
         If Not IsNumeric(Bell_Delay.Text) Then
             ErrorProvider1.SetError(Bell_Delay, "Not a numeric value.")
@@ -446,7 +446,7 @@ Partial Public Class Form2
 
 
     End Sub
-    Private Sub Slide24_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles slide_Bell_Delay.ValueChanged
+    Private Sub slide_Bell_Delay_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles slide_Bell_Delay.ValueChanged
         User_Change_Data_Flg = True
         Bell_Delay.ForeColor = Color.Red
         Bell_Delay.Text = Int(slide_Bell_Delay.Value)

@@ -3,7 +3,7 @@ Imports System.IO.Ports
 Partial Public Class Form2
     Inherits System.Windows.Forms.Form
 
-    Private Sub recall_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Default_Btn.Click
+    Private Sub Default_Btn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Default_Btn.Click
         If factory_flg Then '不須防呆
         Else
             msgbox_num = 5 '要確認是否要回復原廠設定
@@ -284,7 +284,7 @@ Partial Public Class Form2
     ''' slider update. Apply is one button shared by all boxes, so its state follows the box edited
     ''' last.
     ''' </summary>
-    Private Sub P1_t09_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Roll_Cmd.TextChanged
+    Private Sub Roll_Cmd_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Roll_Cmd.TextChanged
         User_Change_Data_Flg = True
         If IsNumeric(Roll_Cmd.Text) = False Then
             ErrorProvider1.SetError(Roll_Cmd, "Not a numeric value.")
@@ -310,7 +310,7 @@ Partial Public Class Form2
         End Try
     End Sub
 
-    Private Sub Slide13_ValueChanged1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles slide_Roll_Cmd.ValueChanged
+    Private Sub slide_Roll_Cmd_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles slide_Roll_Cmd.ValueChanged
         User_Change_Data_Flg = True
         Roll_Cmd.ForeColor = Color.Red
         Roll_Cmd.Text = Int(slide_Roll_Cmd.Value)

@@ -44,7 +44,7 @@ Public Class ResourcesTests
         Next
     End Sub
 
-    ' Split as recall_Click splits them, the factory settings give entries 0 to 24 in the ranges
+    ' Split as Default_Btn_Click splits them, the factory settings give entries 0 to 24 in the ranges
     ' that Open_setting_Click and the value boxes accept.
     <Fact>
     Public Sub FactorySettingsSplitIntoEntriesInRange()
