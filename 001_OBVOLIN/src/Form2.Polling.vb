@@ -347,13 +347,13 @@ Partial Public Class Form2
                 PictureBox39.BackgroundImage = My.Resources._on
                 Label_RPM_Gain_2.Text = Main_9_8_0_str
                 _on_off_flg = True
-                PendingAckFlag = True
+                RPM_Gain_On_Flg = True
             ElseIf _Data_Str.RPM_Gain >= 1000 And _Data_Str.RPM_Gain <= 1100 Then
                 RPM_Gain.Text = (_Data_Str.RPM_Gain - 1000).ToString
                 PictureBox39.BackgroundImage = My.Resources.off
                 Label_RPM_Gain_2.Text = Main_9_8_1_str
                 _on_off_flg = False
-                PendingAckFlag = False
+                RPM_Gain_On_Flg = False
             End If
 
 

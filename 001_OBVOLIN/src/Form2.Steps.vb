@@ -395,24 +395,24 @@ Partial Public Class Form2
     ''' test ignores case. The array is first sized for every file in the folder and then trimmed to
     ''' the number of matches.
     ''' </summary>
-    Private Sub subGetFolderAllImageFileName(ByVal FolderPath As String, ByRef tmpStrArray() As String)
+    Private Sub subGetFolderAllTxtFileName(ByVal FolderPath As String, ByRef tmpStrArray() As String)
         Dim CurDir As New DirectoryInfo(FolderPath)
         Dim aFiles() As FileInfo = CurDir.GetFiles
         Dim sExtension As String
-        Dim flgT As Integer
+        Dim txtCount As Integer
         If aFiles.Length > 0 Then
             ReDim tmpStrArray(aFiles.GetUpperBound(0))
             For iFiles As Integer = 0 To aFiles.GetUpperBound(0)
                 sExtension = aFiles(iFiles).Extension   ' 取得副檔名
                 Select Case sExtension.ToLower
                     Case ".txt"         ' *.txt副档名过滤
-                        flgT = flgT + 1
-                        tmpStrArray(flgT - 1) = aFiles(iFiles).FullName
+                        txtCount = txtCount + 1
+                        tmpStrArray(txtCount - 1) = aFiles(iFiles).FullName
                 End Select
             Next iFiles
-            ' With files present but none ending in .txt, flgT is 0. This line then leaves a
+            ' With files present but none ending in .txt, txtCount is 0. This line then leaves a
             ' zero-length array while flg_file_exit is still True, so callers get an empty list.
-            ReDim Preserve tmpStrArray(flgT - 1)
+            ReDim Preserve tmpStrArray(txtCount - 1)
             flg_file_exit = True
         Else
             ' An empty folder leaves tmpStrArray as the previous call left it, and only
@@ -453,7 +453,7 @@ Partial Public Class Form2
         Dim t As UInt16 = 0, j As Short
 
         '讀取G3資料夾的參數名
-        subGetFolderAllImageFileName(file_na, saFilePathArray)
+        subGetFolderAllTxtFileName(file_na, saFilePathArray)
         If flg_file_exit = True Then
             ReDim vsF1(saFilePathArray.Length - 1)
             While i <= vsF1.GetUpperBound(0)
@@ -484,7 +484,7 @@ Partial Public Class Form2
             End While
         End If
 
-        subGetFolderAllImageFileName(file_na, saFilePathArray)
+        subGetFolderAllTxtFileName(file_na, saFilePathArray)
         If flg_file_exit = True Then
             ReDim saFPA(saFilePathArray.Length - 1)
             ScVal = 0

@@ -279,9 +279,9 @@ Partial Public Class Form2
     Private Sub PictureBox39_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox39.Click
         User_Change_Data_Flg = True
         ' Unlike the Yaw_D toggle, this flag flips before the branch, so the branch reads the new
-        ' state. _on_off_flg always ends equal to PendingAckFlag.
-        PendingAckFlag = Not PendingAckFlag
-        If PendingAckFlag = False Then
+        ' state. _on_off_flg always ends equal to RPM_Gain_On_Flg.
+        RPM_Gain_On_Flg = Not RPM_Gain_On_Flg
+        If RPM_Gain_On_Flg = False Then
             PictureBox39.BackgroundImage = My.Resources.off
             ' The label text follows the toggle: Main_9_8_1_str when off and Main_9_8_0_str when
             ' on.
@@ -480,11 +480,11 @@ Partial Public Class Form2
             ' flips it before drawing. For text "1" the flag goes True, the click flips it to
             ' False, and that shows the on image and writes 1 back.
             If (Int(Piro_Flag.Text) = 1) Then
-                ScanActiveFlag = True
+                Piro_Off_Flg = True
                 PictureBox3_Click(sender, e)
             End If
             If (Int(Piro_Flag.Text) = 0) Then
-                ScanActiveFlag = False
+                Piro_Off_Flg = False
                 PictureBox3_Click(sender, e)
             End If
 
@@ -510,15 +510,15 @@ Partial Public Class Form2
                 Apply.Enabled = False
             End If
             Bell_Delay_Flag.ForeColor = Color.Red
-            ' Same preset-then-toggle pattern as Piro_Flag. Text "1" sets PollActiveFlag True,
-            ' then PictureBox4_Click flips it to False and enables the Bell_Delay pair. Any value
-            ' other than 0 or 1 leaves the toggle untouched.
+            ' Same preset-then-toggle pattern as Piro_Flag. Text "1" sets Bell_Delay_Off_Flg
+            ' True, then PictureBox4_Click flips it to False and enables the Bell_Delay pair. Any
+            ' value other than 0 or 1 leaves the toggle untouched.
             If (Int(Bell_Delay_Flag.Text) = 1) Then
-                PollActiveFlag = True
+                Bell_Delay_Off_Flg = True
                 PictureBox4_Click(sender, e)
             End If
             If (Int(Bell_Delay_Flag.Text) = 0) Then
-                PollActiveFlag = False
+                Bell_Delay_Off_Flg = False
                 PictureBox4_Click(sender, e)
             End If
 
@@ -527,13 +527,13 @@ Partial Public Class Form2
 
     End Sub
     ''' <summary>
-    ''' ScanActiveFlag reads inverted against the picture. After the flip, False means the on image
-    ''' and Piro_Flag text 1, and True means off and text 0.
+    ''' After the flip, Piro_Off_Flg False means the on image and Piro_Flag text 1, and True means
+    ''' off and text 0.
     ''' </summary>
     Private Sub PictureBox3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox3.Click
         User_Change_Data_Flg = True
-        ScanActiveFlag = Not ScanActiveFlag
-        If ScanActiveFlag = False Then
+        Piro_Off_Flg = Not Piro_Off_Flg
+        If Piro_Off_Flg = False Then
             PictureBox3.BackgroundImage = My.Resources._on
             Piro_Flag.Text = 1
         Else
@@ -543,13 +543,13 @@ Partial Public Class Form2
         End If
     End Sub
     ''' <summary>
-    ''' PollActiveFlag reads inverted against the picture. After the flip, False means on,
-    ''' Bell_Delay_Flag text 1, and the Bell_Delay box and slider enabled.
+    ''' After the flip, Bell_Delay_Off_Flg False means on, Bell_Delay_Flag text 1, and the
+    ''' Bell_Delay box and slider enabled.
     ''' </summary>
     Private Sub PictureBox4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox4.Click
         User_Change_Data_Flg = True
-        PollActiveFlag = Not PollActiveFlag
-        If PollActiveFlag = False Then
+        Bell_Delay_Off_Flg = Not Bell_Delay_Off_Flg
+        If Bell_Delay_Off_Flg = False Then
             PictureBox4.BackgroundImage = My.Resources._on
             Bell_Delay_Flag.Text = 1
             ' The blue gradient marks the slider as active. The LightGray to WhiteSmoke gradient

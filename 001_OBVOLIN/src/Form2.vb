@@ -425,10 +425,10 @@ Partial Public Class Form2
     Public BT_firstcom As String
     Public BT_reset As UShort
     Public down_chk_2 As Boolean
-    Public PendingAckFlag As Boolean
+    Public RPM_Gain_On_Flg As Boolean
     Public _on_off_flg As Boolean
-    Private ScanActiveFlag As Boolean
-    Private PollActiveFlag As Boolean
+    Private Piro_Off_Flg As Boolean
+    Private Bell_Delay_Off_Flg As Boolean
     Public Yaw_D_Flg As Boolean
     Public Yaw_D_Off As Boolean
     Public User_Click_flg As Boolean
