@@ -6,19 +6,6 @@ Imports System.IO.Ports
 Partial Public Class Form2
     Inherits System.Windows.Forms.Form
 
-#Region "Threading"
-#End Region
-#Region "Serial Port Const"
-#End Region
-#Region "Temp data"
-    '--------------------------------------------------
-    '--------------------------------------------------
-#End Region
-#Region "Connect with bluetooth?"
-#End Region
-#Region "Data Changing check "
-#End Region
-
 #Region "Form & combobox show"
     Private Sub Form2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         P1Input.Visible = False : TextBox1.Visible = False : cmbCOM.Visible = False : recall.Visible = False : cmbCOM.Visible = False : P1Input.Visible = False : Pro_value.Visible = False : rec_setting.Visible = False : ComboBox1.Visible = False : Save.Visible = False : connectBtn.Visible = False : recall.Visible = False : Open_setting.Visible = False : ComboBox2.Visible = False : Button8.Visible = False : Update_Btn.Visible = False : Clean.Visible = False : CheckBox5.Visible = True
@@ -132,8 +119,6 @@ Partial Public Class Form2
     Private Sub connectBtn_Click(ByVal sender As Object, ByVal e As EventArgs)
         Dim status As FT_STATUS
         Dim devID As Short
-        Dim devIDUint As UInt16 = 0
-        Dim z As Boolean = False
         ToolStrip_Status.BackgroundImage = My.Resources.Status_Yellow
         ToolStrip_Status.Text = "Linking..."
         ToolStrip_txtStatus.Image = My.Resources._3GX_c
@@ -143,7 +128,7 @@ Partial Public Class Form2
             ' only while the device is found and its port opens.
             check_USB = False
             status = FT_Open(0, m_hPort)
-            If status.ToString = "FT_OK" Then
+            If status = FT_STATUS.FT_OK Then
                 FT_GetComPortNumber(m_hPort, devID)
                 mPortName = ("COM" + devID.ToString())
                 FT_Close(m_hPort)
@@ -243,7 +228,6 @@ Partial Public Class Form2
     End Sub
 
     Public Sub rec_data()
-        Dim LoopIndex As Integer = 0
         Dim Counter As UInt64 = 0
         Try
             While working
@@ -277,8 +261,8 @@ Partial Public Class Form2
                 RS232.ReadTimeout = 6000
 
                 ' The frame is 37 bytes, indices 0..36. This loop fills 3..36 with raw bytes.
-                For LoopIndexs As Integer = 3 To 36
-                    aryData(LoopIndexs) = RS232.ReadByte()
+                For LoopIndex As Integer = 3 To 36
+                    aryData(LoopIndex) = RS232.ReadByte()
                 Next
 
                 Counter = Counter + 1
@@ -308,13 +292,9 @@ Partial Public Class Form2
                 Version.Text = CSng(aryData(10) / 10).ToString()
 
 
-                Dim rec_lowbyte As Int16 = aryData(11)
-
                 For wordc As Integer = 1 To 12
                     Dim rt_byte(1) As Byte
                     Dim rt_value As Int16
-                    Dim Splt_high(1) As Byte
-                    Dim Splt_low(1) As Byte
                     ' Word n sits at bytes 2n+10 and 2n+11, so words 1..12 cover bytes 12..35.
                     ' BitConverter follows machine byte order, which is little-endian on Windows
                     ' x86/x64: bytes 0x2C,0x01 give 300.
@@ -477,8 +457,6 @@ Partial Public Class Form2
 
     Public Sub rec_data_25byte()
 
-        Dim Checksum As Integer = 0
-        Dim count As Integer = 0
         TextBox1.Text = ""
         Try
 
@@ -535,7 +513,6 @@ Partial Public Class Form2
         Dim nextChar As String
         ' Stale input is flushed so the 'G' below answers this '$' and not earlier traffic.
         nextChar = RS232.ReadExisting()
-        nextChar = ""
         TimeOutTimer = Environment.TickCount
         Dim G_char As Integer
         G_char = 0

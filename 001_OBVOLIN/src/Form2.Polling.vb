@@ -14,8 +14,6 @@ Partial Public Class Form2
 
 
         Dim rec_msg_byte(119) As Byte
-        Dim check_point As UInteger = 0
-        Dim read_ok_flg As Boolean = False
         Dim n_link_chk As UInt16 = 0
 
         While RS232.IsOpen
@@ -158,21 +156,20 @@ Partial Public Class Form2
                         If Read_Btn_Click = True Then
                             show_setting()
                             MsgBox("Read OK!")
-                            read_ok_flg = True
                         End If
 
                         Read_Btn_Click = False
 
 
-                        If (Set_Speed_Group.ActiveTab).Index = 2 Then
+                        If Set_Speed_Group.ActiveTab.Index = 2 Then
                             Try
 
                                 If Not Gear_rate.Text = "" Then
-                                    Rpm_cmd.Text = CInt(_Data_Str.RPM_Cmd).ToString
+                                    Rpm_cmd.Text = _Data_Str.RPM_Cmd.ToString
 
 
                                     Dim RPM_Gear_D As Single
-                                    RPM_Gear_D = CStr(Gear_rate.Text)
+                                    RPM_Gear_D = Gear_rate.Text
 
                                     ' Example: RPM_Cmd 2000 with gear rate 8.5 gives 235.29, which
                                     ' CInt rounds to 235.
@@ -254,7 +251,6 @@ Partial Public Class Form2
                         Catch ex As Exception
                             k_check_fail += 1
                             RS232.Write("#C3G")
-                            k_check_number = 0
                             For k_check_number = 0 To rec_buff_byte.Length - 1
                                 RS232.Write(rec_buff_byte, k_check_number, 1)
                             Next
@@ -412,10 +408,10 @@ Partial Public Class Form2
 
 
         If CheckBox4.Checked = 0 Then
-            slide_Pit_Rate.Value = (CInt(int16_HFtemp))
+            slide_Pit_Rate.Value = int16_HFtemp
         End If
         If CheckBox4.Checked = True Then
-            slide_Pit_Rate.Value = (CInt(int16_HFtemp * -1))
+            slide_Pit_Rate.Value = int16_HFtemp * -1
         End If
 
         int16_HFtemp = _Data_Str.Roll_Rate
@@ -428,10 +424,10 @@ Partial Public Class Form2
         Roll_Rate.Text = int16_HFtemp.ToString
 
         If CheckBox1.Checked = 0 Then
-            slide_Roll_Rate.Value = (CInt(int16_HFtemp))
+            slide_Roll_Rate.Value = int16_HFtemp
         End If
         If CheckBox1.Checked = True Then
-            slide_Roll_Rate.Value = (CInt(int16_HFtemp * -1))
+            slide_Roll_Rate.Value = int16_HFtemp * -1
         End If
 
         int16_HFtemp = _Data_Str.Ele_Rate
@@ -444,10 +440,10 @@ Partial Public Class Form2
         Ele_Rate.Text = int16_HFtemp.ToString
 
         If CheckBox3.Checked = 0 Then
-            slide_Ele_Rate.Value = (CInt(int16_HFtemp))
+            slide_Ele_Rate.Value = int16_HFtemp
         End If
         If CheckBox3.Checked = True Then
-            slide_Ele_Rate.Value = (CInt(int16_HFtemp * -1))
+            slide_Ele_Rate.Value = int16_HFtemp * -1
         End If
 
 
@@ -461,15 +457,15 @@ Partial Public Class Form2
         Yaw_Rate.Text = int16_HFtemp.ToString
 
         If CheckBox2.Checked = 0 Then
-            slide_Yaw_Rate.Value = (CInt(int16_HFtemp))
+            slide_Yaw_Rate.Value = int16_HFtemp
         End If
         If CheckBox2.Checked = True Then
-            slide_Yaw_Rate.Value = (CInt(int16_HFtemp * -1))
+            slide_Yaw_Rate.Value = int16_HFtemp * -1
         End If
 
         ' Limits are stored at 50 times the shown value, e.g. 5000 shows as 100, clamped to
         ' 0..200.
-        int16_Ail_Limit = Val(_Data_Str.Ail_Limit) / 50
+        int16_Ail_Limit = _Data_Str.Ail_Limit / 50
         If int16_Ail_Limit >= 200 Then
             int16_Ail_Limit = 200
         End If
@@ -480,7 +476,7 @@ Partial Public Class Form2
         slide_Ail_Limit.Value = (Int(Ail_Limit.Text))
 
 
-        int16_Ele_Limit = Val(_Data_Str.Ele_Limit) / 50
+        int16_Ele_Limit = _Data_Str.Ele_Limit / 50
         If int16_Ele_Limit >= 200 Then
             int16_Ele_Limit = 200
         End If

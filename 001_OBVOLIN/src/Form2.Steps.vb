@@ -466,7 +466,7 @@ Partial Public Class Form2
                 k = 2
                 ' Linear search from index 2, so a name already listed is not added a second time.
                 While k <= ComboBox2.Items.Count - 1
-                    If vsF1(CInt(i)) = ComboBox2.Items(k) Then
+                    If vsF1(i) = ComboBox2.Items(k) Then
                         flg = True
                     End If
                     k = k + 1
@@ -474,10 +474,10 @@ Partial Public Class Form2
 
                 If flg = False Then
                     ' Files named rev or log are never listed.
-                    If vsF1(CInt(i)) = "rev" Or vsF1(CInt(i)) = "log" Then
+                    If vsF1(i) = "rev" Or vsF1(i) = "log" Then
 
                     Else
-                        ComboBox2.Items.Add(vsF1(CInt(i)))
+                        ComboBox2.Items.Add(vsF1(i))
                     End If
                 End If
                 i = i + 1

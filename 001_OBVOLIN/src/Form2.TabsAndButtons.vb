@@ -522,7 +522,7 @@ Partial Public Class Form2
             rvc(22) = _Data_Str.Setting.index22.ToString
             If _on_off_flg = True Then
                 ' When _on_off_flg is True, the text is saved as typed, with no conversion.
-                rvc(24) = RPM_Gain.Text.ToString
+                rvc(24) = RPM_Gain.Text
             Else
                 ' When _on_off_flg is False, the gain is stored offset by 1000, so text "350" is
                 ' saved as "1350". Text that CUShort cannot convert throws, the catch shows "Error

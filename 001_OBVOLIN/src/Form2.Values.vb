@@ -25,7 +25,6 @@ Partial Public Class Form2
             End If
 
             Dim tmp10_count As Int16 = 0
-            Dim send_count As UInt32 = 0
 
             ' InStrRev returns the position of the last CR, and Left keeps the text up to and
             ' including it, dropping anything after. With no CR it returns 0, and the split gives
@@ -54,7 +53,6 @@ Partial Public Class Form2
     ''' </summary>
     Public Function data_to_percent(ByVal flg As Boolean, ByVal upper As Single, ByVal lower As Single, ByVal data As Single)
         Dim tmp As Int16
-        tmp = 0
         If flg Then
             tmp = Math.Round(100 * (1 - (upper - data) / (upper - lower)))
         Else
