@@ -462,11 +462,11 @@ Partial Public Class Form2
 
             ' This reads exactly 26 bytes, indices 0..25. Any read past the 5 second timeout shows
             ' the exception text.
-            Dim yourArray(25) As Byte
+            Dim rec_bytes(25) As Byte
             RS232.ReadTimeout = 5000
 
             For LoopIndex As Integer = 0 To 25
-                yourArray(LoopIndex) = RS232.ReadByte()
+                rec_bytes(LoopIndex) = RS232.ReadByte()
                 My.Application.DoEvents()
             Next
 

@@ -209,13 +209,13 @@ Partial Public Class Form2
                         _Data_Str.Empty = 0
                     End If
                     Dim rec_buff_byte(Marshal.SizeOf(_Data_Str) - 1) As Byte
-                    Dim ptr000 As IntPtr = Marshal.AllocCoTaskMem(Marshal.SizeOf(_Data_Str))
+                    Dim block_ptr As IntPtr = Marshal.AllocCoTaskMem(Marshal.SizeOf(_Data_Str))
 
-                    Marshal.StructureToPtr(_Data_Str, ptr000, False)
+                    Marshal.StructureToPtr(_Data_Str, block_ptr, False)
                     ' Only Size-1 bytes are copied, leaving the last byte free for the checksum
                     ' written below.
-                    Marshal.Copy(ptr000, rec_buff_byte, 0, Marshal.SizeOf(_Data_Str) - 1)
-                    Marshal.FreeCoTaskMem(ptr000)
+                    Marshal.Copy(block_ptr, rec_buff_byte, 0, Marshal.SizeOf(_Data_Str) - 1)
+                    Marshal.FreeCoTaskMem(block_ptr)
 
                     Dim g_bSum_Data As ULong = 0
                     ' The same checksum rule is used on receive: the low byte of the sum of every
@@ -390,100 +390,100 @@ Partial Public Class Form2
     ''' checked box reverses only the slider direction; the text keeps the signed value.
     ''' </summary>
     Public Sub Show_Joystick_And_Setting()
-        Dim int16_Ail_Limit As Integer
-        Dim int16_Ele_Limit As Integer
+        Dim shown_Ail_Limit As Integer
+        Dim shown_Ele_Limit As Integer
 
-        Dim int16_Yaw_LLimit As Short
+        Dim shown_Yaw_LLimit As Short
 
-        Dim int16_HFtemp As Short
+        Dim shown_Rate As Short
 
-        int16_HFtemp = _Data_Str.Pit_Rate
-        If int16_HFtemp >= 120 Then
-            int16_HFtemp = 120
+        shown_Rate = _Data_Str.Pit_Rate
+        If shown_Rate >= 120 Then
+            shown_Rate = 120
         End If
-        If int16_HFtemp <= -120 Then
-            int16_HFtemp = -120
+        If shown_Rate <= -120 Then
+            shown_Rate = -120
         End If
-        Pit_Rate.Text = int16_HFtemp.ToString
+        Pit_Rate.Text = shown_Rate.ToString
 
 
         If CheckBox4.Checked = 0 Then
-            slide_Pit_Rate.Value = int16_HFtemp
+            slide_Pit_Rate.Value = shown_Rate
         End If
         If CheckBox4.Checked = True Then
-            slide_Pit_Rate.Value = int16_HFtemp * -1
+            slide_Pit_Rate.Value = shown_Rate * -1
         End If
 
-        int16_HFtemp = _Data_Str.Roll_Rate
-        If int16_HFtemp >= 300 Then
-            int16_HFtemp = 300
+        shown_Rate = _Data_Str.Roll_Rate
+        If shown_Rate >= 300 Then
+            shown_Rate = 300
         End If
-        If int16_HFtemp <= -300 Then
-            int16_HFtemp = -300
+        If shown_Rate <= -300 Then
+            shown_Rate = -300
         End If
-        Roll_Rate.Text = int16_HFtemp.ToString
+        Roll_Rate.Text = shown_Rate.ToString
 
         If CheckBox1.Checked = 0 Then
-            slide_Roll_Rate.Value = int16_HFtemp
+            slide_Roll_Rate.Value = shown_Rate
         End If
         If CheckBox1.Checked = True Then
-            slide_Roll_Rate.Value = int16_HFtemp * -1
+            slide_Roll_Rate.Value = shown_Rate * -1
         End If
 
-        int16_HFtemp = _Data_Str.Ele_Rate
-        If int16_HFtemp >= 300 Then
-            int16_HFtemp = 300
+        shown_Rate = _Data_Str.Ele_Rate
+        If shown_Rate >= 300 Then
+            shown_Rate = 300
         End If
-        If int16_HFtemp <= -300 Then
-            int16_HFtemp = -300
+        If shown_Rate <= -300 Then
+            shown_Rate = -300
         End If
-        Ele_Rate.Text = int16_HFtemp.ToString
+        Ele_Rate.Text = shown_Rate.ToString
 
         If CheckBox3.Checked = 0 Then
-            slide_Ele_Rate.Value = int16_HFtemp
+            slide_Ele_Rate.Value = shown_Rate
         End If
         If CheckBox3.Checked = True Then
-            slide_Ele_Rate.Value = int16_HFtemp * -1
+            slide_Ele_Rate.Value = shown_Rate * -1
         End If
 
 
-        int16_HFtemp = _Data_Str.Yaw_Rate
-        If int16_HFtemp >= 600 Then
-            int16_HFtemp = 600
+        shown_Rate = _Data_Str.Yaw_Rate
+        If shown_Rate >= 600 Then
+            shown_Rate = 600
         End If
-        If int16_HFtemp <= -600 Then
-            int16_HFtemp = -600
+        If shown_Rate <= -600 Then
+            shown_Rate = -600
         End If
-        Yaw_Rate.Text = int16_HFtemp.ToString
+        Yaw_Rate.Text = shown_Rate.ToString
 
         If CheckBox2.Checked = 0 Then
-            slide_Yaw_Rate.Value = int16_HFtemp
+            slide_Yaw_Rate.Value = shown_Rate
         End If
         If CheckBox2.Checked = True Then
-            slide_Yaw_Rate.Value = int16_HFtemp * -1
+            slide_Yaw_Rate.Value = shown_Rate * -1
         End If
 
         ' Limits are stored at 50 times the shown value, e.g. 5000 shows as 100, clamped to
         ' 0..200.
-        int16_Ail_Limit = _Data_Str.Ail_Limit / 50
-        If int16_Ail_Limit >= 200 Then
-            int16_Ail_Limit = 200
+        shown_Ail_Limit = _Data_Str.Ail_Limit / 50
+        If shown_Ail_Limit >= 200 Then
+            shown_Ail_Limit = 200
         End If
-        If int16_Ail_Limit <= 0 Then
-            int16_Ail_Limit = 0
+        If shown_Ail_Limit <= 0 Then
+            shown_Ail_Limit = 0
         End If
-        Ail_Limit.Text = int16_Ail_Limit.ToString
+        Ail_Limit.Text = shown_Ail_Limit.ToString
         slide_Ail_Limit.Value = (Int(Ail_Limit.Text))
 
 
-        int16_Ele_Limit = _Data_Str.Ele_Limit / 50
-        If int16_Ele_Limit >= 200 Then
-            int16_Ele_Limit = 200
+        shown_Ele_Limit = _Data_Str.Ele_Limit / 50
+        If shown_Ele_Limit >= 200 Then
+            shown_Ele_Limit = 200
         End If
-        If int16_Ele_Limit <= 0 Then
-            int16_Ele_Limit = 0
+        If shown_Ele_Limit <= 0 Then
+            shown_Ele_Limit = 0
         End If
-        Ele_Limit.Text = int16_Ele_Limit.ToString
+        Ele_Limit.Text = shown_Ele_Limit.ToString
         slide_Ele_Limit.Value = (Int(Ele_Limit.Text))
 
         If _Data_Str.E250 = 0 Then
@@ -564,14 +564,14 @@ Partial Public Class Form2
 
         ' The left limit is stored positive and shown negative, clamped to -120..0, e.g. 80 shows
         ' as -80.
-        int16_Yaw_LLimit = _Data_Str.Yaw_LLimit * -1
-        If int16_Yaw_LLimit >= 0 Then
-            int16_Yaw_LLimit = 0
+        shown_Yaw_LLimit = _Data_Str.Yaw_LLimit * -1
+        If shown_Yaw_LLimit >= 0 Then
+            shown_Yaw_LLimit = 0
         End If
-        If int16_Yaw_LLimit <= -120 Then
-            int16_Yaw_LLimit = -120
+        If shown_Yaw_LLimit <= -120 Then
+            shown_Yaw_LLimit = -120
         End If
-        Yaw_LLimit.Text = int16_Yaw_LLimit
+        Yaw_LLimit.Text = shown_Yaw_LLimit
         slide_Yaw_LLimit.Value = (Int(Yaw_LLimit.Text))
 
 

@@ -491,43 +491,43 @@ Partial Public Class Form2
         ' The array holds 26 entries, 0 to 25. Entries 23 and 25 are never set, and String +
         ' treats Nothing as empty, so those lines hold only ";". Every other line is one value
         ' followed by ";" and CRLF, in index order.
-        Dim rvc(25) As String
+        Dim save_line(25) As String
         Dim File_save As String
         Dim save_text As String
         Dim SaveFileDialog1 As SaveFileDialog
         Try
 
-            rvc(0) = _Data_Str.Setting.index0.ToString
-            rvc(1) = _Data_Str.Setting.index1.ToString
-            rvc(2) = _Data_Str.Setting.index2.ToString
-            rvc(3) = _Data_Str.Setting.index3.ToString
-            rvc(4) = _Data_Str.Setting.index4.ToString
-            rvc(5) = _Data_Str.Setting.index5.ToString
-            rvc(6) = _Data_Str.Setting.index6.ToString
-            rvc(7) = _Data_Str.Setting.index7.ToString
-            rvc(8) = _Data_Str.Setting.index8.ToString
-            rvc(9) = _Data_Str.Setting.index9.ToString
-            rvc(10) = _Data_Str.Setting.index10.ToString
-            rvc(11) = _Data_Str.Setting.index11.ToString
-            rvc(12) = _Data_Str.Setting.index12.ToString
-            rvc(13) = _Data_Str.Setting.index13.ToString
-            rvc(14) = _Data_Str.Setting.index14.ToString
-            rvc(15) = _Data_Str.Setting.index15.ToString
-            rvc(16) = _Data_Str.Setting.index16.ToString
-            rvc(17) = _Data_Str.Setting.index17.ToString
-            rvc(18) = _Data_Str.Setting.index18.ToString
-            rvc(19) = _Data_Str.Setting.index19.ToString
-            rvc(20) = _Data_Str.Setting.index20.ToString
-            rvc(21) = _Data_Str.Setting.index21.ToString
-            rvc(22) = _Data_Str.Setting.index22.ToString
+            save_line(0) = _Data_Str.Setting.index0.ToString
+            save_line(1) = _Data_Str.Setting.index1.ToString
+            save_line(2) = _Data_Str.Setting.index2.ToString
+            save_line(3) = _Data_Str.Setting.index3.ToString
+            save_line(4) = _Data_Str.Setting.index4.ToString
+            save_line(5) = _Data_Str.Setting.index5.ToString
+            save_line(6) = _Data_Str.Setting.index6.ToString
+            save_line(7) = _Data_Str.Setting.index7.ToString
+            save_line(8) = _Data_Str.Setting.index8.ToString
+            save_line(9) = _Data_Str.Setting.index9.ToString
+            save_line(10) = _Data_Str.Setting.index10.ToString
+            save_line(11) = _Data_Str.Setting.index11.ToString
+            save_line(12) = _Data_Str.Setting.index12.ToString
+            save_line(13) = _Data_Str.Setting.index13.ToString
+            save_line(14) = _Data_Str.Setting.index14.ToString
+            save_line(15) = _Data_Str.Setting.index15.ToString
+            save_line(16) = _Data_Str.Setting.index16.ToString
+            save_line(17) = _Data_Str.Setting.index17.ToString
+            save_line(18) = _Data_Str.Setting.index18.ToString
+            save_line(19) = _Data_Str.Setting.index19.ToString
+            save_line(20) = _Data_Str.Setting.index20.ToString
+            save_line(21) = _Data_Str.Setting.index21.ToString
+            save_line(22) = _Data_Str.Setting.index22.ToString
             If _on_off_flg = True Then
                 ' When _on_off_flg is True, the text is saved as typed, with no conversion.
-                rvc(24) = RPM_Gain.Text
+                save_line(24) = RPM_Gain.Text
             Else
                 ' When _on_off_flg is False, the gain is stored offset by 1000, so text "350" is
                 ' saved as "1350". Text that CUShort cannot convert throws, the catch shows "Error
                 ' Value", and no file is written.
-                rvc(24) = (CUShort(RPM_Gain.Text) + 1000).ToString
+                save_line(24) = (CUShort(RPM_Gain.Text) + 1000).ToString
             End If
 
 
@@ -538,32 +538,32 @@ Partial Public Class Form2
             SaveFileDialog1.RestoreDirectory = True                                                       '顯示最近開啟檔案
             SaveFileDialog1.ShowDialog()                                                                  '顯示檔案開啟對話方塊
             File_save = SaveFileDialog1.FileName
-            save_text = rvc(0) + ";" + vbCrLf _
-            + rvc(1) + ";" + vbCrLf _
-            + rvc(2) + ";" + vbCrLf _
-            + rvc(3) + ";" + vbCrLf _
-            + rvc(4) + ";" + vbCrLf _
-            + rvc(5) + ";" + vbCrLf _
-            + rvc(6) + ";" + vbCrLf _
-            + rvc(7) + ";" + vbCrLf _
-            + rvc(8) + ";" + vbCrLf _
-            + rvc(9) + ";" + vbCrLf _
-            + rvc(10) + ";" + vbCrLf _
-            + rvc(11) + ";" + vbCrLf _
-            + rvc(12) + ";" + vbCrLf _
-            + rvc(13) + ";" + vbCrLf _
-            + rvc(14) + ";" + vbCrLf _
-            + rvc(15) + ";" + vbCrLf _
-            + rvc(16) + ";" + vbCrLf _
-            + rvc(17) + ";" + vbCrLf _
-            + rvc(18) + ";" + vbCrLf _
-            + rvc(19) + ";" + vbCrLf _
-            + rvc(20) + ";" + vbCrLf _
-            + rvc(21) + ";" + vbCrLf _
-            + rvc(22) + ";" + vbCrLf _
-            + rvc(23) + ";" + vbCrLf _
-            + rvc(24) + ";" + vbCrLf _
-            + rvc(25) + ";"
+            save_text = save_line(0) + ";" + vbCrLf _
+            + save_line(1) + ";" + vbCrLf _
+            + save_line(2) + ";" + vbCrLf _
+            + save_line(3) + ";" + vbCrLf _
+            + save_line(4) + ";" + vbCrLf _
+            + save_line(5) + ";" + vbCrLf _
+            + save_line(6) + ";" + vbCrLf _
+            + save_line(7) + ";" + vbCrLf _
+            + save_line(8) + ";" + vbCrLf _
+            + save_line(9) + ";" + vbCrLf _
+            + save_line(10) + ";" + vbCrLf _
+            + save_line(11) + ";" + vbCrLf _
+            + save_line(12) + ";" + vbCrLf _
+            + save_line(13) + ";" + vbCrLf _
+            + save_line(14) + ";" + vbCrLf _
+            + save_line(15) + ";" + vbCrLf _
+            + save_line(16) + ";" + vbCrLf _
+            + save_line(17) + ";" + vbCrLf _
+            + save_line(18) + ";" + vbCrLf _
+            + save_line(19) + ";" + vbCrLf _
+            + save_line(20) + ";" + vbCrLf _
+            + save_line(21) + ";" + vbCrLf _
+            + save_line(22) + ";" + vbCrLf _
+            + save_line(23) + ";" + vbCrLf _
+            + save_line(24) + ";" + vbCrLf _
+            + save_line(25) + ";"
 
             ' A cancelled dialog leaves FileName empty, so nothing is written even though the text
             ' was built.

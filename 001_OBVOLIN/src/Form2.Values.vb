@@ -24,14 +24,14 @@ Partial Public Class Form2
                 temp_Default = My.Resources.default_2
             End If
 
-            Dim tmp10_count As Int16 = 0
+            Dim last_CR As Int16 = 0
 
             ' InStrRev returns the position of the last CR, and Left keeps the text up to and
             ' including it, dropping anything after. With no CR it returns 0, and the split gives
             ' a single empty field. A position above 32767 overflows the Int16 and lands in the
             ' Catch.
-            tmp10_count = InStrRev(temp_Default, vbCr)
-            temp_Default = Microsoft.VisualBasic.Left(temp_Default, tmp10_count) 'default預設是有輸入參數到ready中的
+            last_CR = InStrRev(temp_Default, vbCr)
+            temp_Default = Microsoft.VisualBasic.Left(temp_Default, last_CR) 'default預設是有輸入參數到ready中的
             recall_dataSep = temp_Default.Split(",".ToCharArray())
             ' The factory values go to the boxes through the settings file loader, in its order.
             Dim factory_file As String = System.IO.Path.GetTempFileName()
