@@ -44,8 +44,8 @@ Public Class ResourcesTests
         Next
     End Sub
 
-    ' Split as Default_Btn_Click splits them, the factory settings give entries 0 to 24 in the ranges
-    ' that Open_setting_Click and the value boxes accept.
+    ' Split as Default_Btn_Click splits them, the factory settings give entries 0 to 24 in the
+    ' ranges that Open_setting_Click and the value boxes accept.
     <Fact>
     Public Sub FactorySettingsSplitIntoEntriesInRange()
         Dim Ranges As New Dictionary(Of Integer, Integer()) From {
