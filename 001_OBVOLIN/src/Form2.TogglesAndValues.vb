@@ -117,7 +117,7 @@ Partial Public Class Form2
     Private Sub slide_Roll_EXP_Level_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles slide_Roll_EXP_Level.ValueChanged
         User_Change_Data_Flg = True
         Roll_EXP_Level.ForeColor = Color.Red
-        Roll_EXP_Level.Text = Int(slide_Roll_EXP_Level.Value)
+        Roll_EXP_Level.Text = slide_Roll_EXP_Level.Value
     End Sub
 
     Private Sub Yaw_Cmd_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Yaw_Cmd.TextChanged
@@ -152,7 +152,7 @@ Partial Public Class Form2
 
         ' Writing the text raises Yaw_Cmd's TextChanged handler, which revalidates the value and
         ' writes it back to this slider.
-        Yaw_Cmd.Text = Int(slide_Yaw_Cmd.Value)
+        Yaw_Cmd.Text = slide_Yaw_Cmd.Value
 
     End Sub
 
@@ -182,7 +182,7 @@ Partial Public Class Form2
     Private Sub slide_Yaw_P_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles slide_Yaw_P.ValueChanged
         User_Change_Data_Flg = True
         Yaw_P.ForeColor = Color.Red
-        Yaw_P.Text = Int(slide_Yaw_P.Value)
+        Yaw_P.Text = slide_Yaw_P.Value
     End Sub
 
     Private Sub Yaw_I_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Yaw_I.TextChanged
@@ -212,7 +212,7 @@ Partial Public Class Form2
     Private Sub slide_Yaw_I_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles slide_Yaw_I.ValueChanged
         User_Change_Data_Flg = True
         Yaw_I.ForeColor = Color.Red
-        Yaw_I.Text = Int(slide_Yaw_I.Value)
+        Yaw_I.Text = slide_Yaw_I.Value
 
     End Sub
 
@@ -242,7 +242,7 @@ Partial Public Class Form2
     Private Sub slide_Rud_ACC_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles slide_Rud_ACC.ValueChanged
         User_Change_Data_Flg = True
         Rud_ACC.ForeColor = Color.Red
-        Rud_ACC.Text = Int(slide_Rud_ACC.Value)
+        Rud_ACC.Text = slide_Rud_ACC.Value
 
 
     End Sub
@@ -273,7 +273,7 @@ Partial Public Class Form2
     Private Sub slide_RPM_Gain_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles slide_RPM_Gain.ValueChanged
         User_Change_Data_Flg = True
         RPM_Gain.ForeColor = Color.Red
-        RPM_Gain.Text = Int(slide_RPM_Gain.Value)
+        RPM_Gain.Text = slide_RPM_Gain.Value
     End Sub
 
     Private Sub PictureBox39_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox39.Click
@@ -325,7 +325,7 @@ Partial Public Class Form2
     Private Sub slide_Ale_Outring_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles slide_Ale_Outring.ValueChanged
         User_Change_Data_Flg = True
         Ale_Outring.ForeColor = Color.Red
-        Ale_Outring.Text = Int(slide_Ale_Outring.Value)
+        Ale_Outring.Text = slide_Ale_Outring.Value
 
     End Sub
 
@@ -356,7 +356,7 @@ Partial Public Class Form2
     Private Sub slide_Ele_Outring_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles slide_Ele_Outring.ValueChanged
         User_Change_Data_Flg = True
         Ele_Outring.ForeColor = Color.Red
-        Ele_Outring.Text = Int(slide_Ele_Outring.Value)
+        Ele_Outring.Text = slide_Ele_Outring.Value
 
 
     End Sub
@@ -387,7 +387,7 @@ Partial Public Class Form2
     Private Sub slide_Back_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles slide_Back.ValueChanged
         User_Change_Data_Flg = True
         Back.ForeColor = Color.Red
-        Back.Text = Int(slide_Back.Value)
+        Back.Text = slide_Back.Value
 
 
     End Sub
@@ -419,7 +419,7 @@ Partial Public Class Form2
     End Sub
     Private Sub slide_Piro_Opt_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles slide_Piro_Opt.ValueChanged
         Piro_Opt.ForeColor = Color.Red
-        Piro_Opt.Text = Int(slide_Piro_Opt.Value)
+        Piro_Opt.Text = slide_Piro_Opt.Value
         User_Change_Data_Flg = True
     End Sub
     Private Sub Bell_Delay_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Bell_Delay.TextChanged
@@ -449,7 +449,7 @@ Partial Public Class Form2
     Private Sub slide_Bell_Delay_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles slide_Bell_Delay.ValueChanged
         User_Change_Data_Flg = True
         Bell_Delay.ForeColor = Color.Red
-        Bell_Delay.Text = Int(slide_Bell_Delay.Value)
+        Bell_Delay.Text = slide_Bell_Delay.Value
 
     End Sub
 

@@ -311,7 +311,7 @@ Partial Public Class Form2
     Private Sub slide_Roll_Cmd_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles slide_Roll_Cmd.ValueChanged
         User_Change_Data_Flg = True
         Roll_Cmd.ForeColor = Color.Red
-        Roll_Cmd.Text = Int(slide_Roll_Cmd.Value)
+        Roll_Cmd.Text = slide_Roll_Cmd.Value
     End Sub
 
     Private Sub Cyclic_Pump_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cyclic_Pump.TextChanged
@@ -342,7 +342,7 @@ Partial Public Class Form2
     Private Sub slide_Cyclic_Pump_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles slide_Cyclic_Pump.ValueChanged
         User_Change_Data_Flg = True
         Cyclic_Pump.ForeColor = Color.Red
-        Cyclic_Pump.Text = Int(slide_Cyclic_Pump.Value)
+        Cyclic_Pump.Text = slide_Cyclic_Pump.Value
     End Sub
 
     Private Sub Pit_Pump_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Pit_Pump.TextChanged
@@ -373,7 +373,7 @@ Partial Public Class Form2
     Private Sub slide_Pit_Pump_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles slide_Pit_Pump.ValueChanged
         User_Change_Data_Flg = True
         Pit_Pump.ForeColor = Color.Red
-        Pit_Pump.Text = Int(slide_Pit_Pump.Value)
+        Pit_Pump.Text = slide_Pit_Pump.Value
     End Sub
 
     Private Sub Ale_Comp_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Ale_Comp.TextChanged
@@ -404,7 +404,7 @@ Partial Public Class Form2
     Private Sub slide_Ale_Comp_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles slide_Ale_Comp.ValueChanged
         User_Change_Data_Flg = True
         Ale_Comp.ForeColor = Color.Red
-        Ale_Comp.Text = Int(slide_Ale_Comp.Value)
+        Ale_Comp.Text = slide_Ale_Comp.Value
     End Sub
 
     Private Sub Ele_Comp_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Ele_Comp.TextChanged
@@ -435,7 +435,7 @@ Partial Public Class Form2
     Private Sub slide_Ele_Comp_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles slide_Ele_Comp.ValueChanged
         User_Change_Data_Flg = True
         Ele_Comp.ForeColor = Color.Red
-        Ele_Comp.Text = Int(slide_Ele_Comp.Value)
+        Ele_Comp.Text = slide_Ele_Comp.Value
     End Sub
 
     Private Sub Ele_Cmd_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Ele_Cmd.TextChanged
@@ -466,7 +466,7 @@ Partial Public Class Form2
     Private Sub slide_Ele_Cmd_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles slide_Ele_Cmd.ValueChanged
         User_Change_Data_Flg = True
         Ele_Cmd.ForeColor = Color.Red
-        Ele_Cmd.Text = Int(slide_Ele_Cmd.Value)
+        Ele_Cmd.Text = slide_Ele_Cmd.Value
     End Sub
 
     Private Sub Cyclic_Soft_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cyclic_Soft.TextChanged
@@ -497,7 +497,7 @@ Partial Public Class Form2
     Private Sub slide_Cyclic_Soft_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles slide_Cyclic_Soft.ValueChanged
         User_Change_Data_Flg = True
         Cyclic_Soft.ForeColor = Color.Red
-        Cyclic_Soft.Text = Int(slide_Cyclic_Soft.Value)
+        Cyclic_Soft.Text = slide_Cyclic_Soft.Value
     End Sub
 
     Private Sub Pit_Soft_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Pit_Soft.TextChanged
@@ -528,7 +528,7 @@ Partial Public Class Form2
     Private Sub slide_Pit_Soft_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles slide_Pit_Soft.ValueChanged
         User_Change_Data_Flg = True
         Pit_Soft.ForeColor = Color.Red
-        Pit_Soft.Text = Int(slide_Pit_Soft.Value)
+        Pit_Soft.Text = slide_Pit_Soft.Value
     End Sub
 
     Private Sub Yaw_D_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Yaw_D.TextChanged
@@ -578,7 +578,7 @@ Partial Public Class Form2
     Private Sub slide_Yaw_D_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles slide_Yaw_D.ValueChanged
         User_Change_Data_Flg = True
         Yaw_D.ForeColor = Color.Red
-        Yaw_D.Text = Int(slide_Yaw_D.Value)
+        Yaw_D.Text = slide_Yaw_D.Value
     End Sub
 
 End Class
